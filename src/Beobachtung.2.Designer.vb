@@ -1,0 +1,54 @@
+Partial Class Beobachtung
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents GB_Vor As System.Windows.Forms.GroupBox
+    Friend WithEvents B_LÖSCH_Vor As System.Windows.Forms.Button
+    Friend WithEvents TB_Vorschau As System.Windows.Forms.TextBox
+    Friend WithEvents GB_Wertung As System.Windows.Forms.GroupBox
+    Friend WithEvents GB_Strafen As System.Windows.Forms.GroupBox
+    Friend WithEvents GB_Newaza As System.Windows.Forms.GroupBox
+    Friend WithEvents GB_Sonst As System.Windows.Forms.GroupBox
+    Friend WithEvents B_Kw As System.Windows.Forms.Button
+    Friend WithEvents B_Kr As System.Windows.Forms.Button
+    Friend WithEvents B_Yr As System.Windows.Forms.Button
+    Friend WithEvents B_Yw As System.Windows.Forms.Button
+    Friend WithEvents B_Ir As System.Windows.Forms.Button
+    Friend WithEvents B_Ww As System.Windows.Forms.Button
+    Friend WithEvents B_Iw As System.Windows.Forms.Button
+    Friend WithEvents B_Wr As System.Windows.Forms.Button
+    Friend WithEvents B_OK_Beob As System.Windows.Forms.Button
+    Friend WithEvents B_FALSCH_Beob As System.Windows.Forms.Button
+    Friend WithEvents B_Sw As System.Windows.Forms.Button
+    Friend WithEvents B_Sr As System.Windows.Forms.Button
+    Friend WithEvents B_Hw As System.Windows.Forms.Button
+    Friend WithEvents B_Hr As System.Windows.Forms.Button
+    Friend WithEvents B_Vr As System.Windows.Forms.Button
+    Friend WithEvents B_Vw As System.Windows.Forms.Button
+    Friend WithEvents B_Mat As System.Windows.Forms.Button
+    Friend WithEvents B_Sonst As System.Windows.Forms.Button
+    Friend WithEvents B_MR As System.Windows.Forms.Button
+    Friend WithEvents Button24 As System.Windows.Forms.Button
+    Friend WithEvents B_def As System.Windows.Forms.Button
+    Friend WithEvents Button25 As System.Windows.Forms.Button
+    Friend WithEvents B_Rolle As System.Windows.Forms.Button
+    Friend WithEvents B_FA As System.Windows.Forms.Button
+    Friend WithEvents B_Griff As System.Windows.Forms.Button
+    Friend WithEvents B_N As System.Windows.Forms.Button
+    Friend WithEvents B_Unsport As System.Windows.Forms.Button
+    Friend WithEvents B_Gr_u_G As System.Windows.Forms.Button
+    Friend WithEvents B_Kawa As System.Windows.Forms.Button
+    Friend WithEvents B_Div As System.Windows.Forms.Button
+    Friend WithEvents B_Ow As System.Windows.Forms.Button
+    Friend WithEvents B_Tw As System.Windows.Forms.Button
+    Friend WithEvents B_zf As System.Windows.Forms.Button
+    Friend WithEvents B_zs As System.Windows.Forms.Button
+    Friend WithEvents B_Tr As System.Windows.Forms.Button
+    Friend WithEvents B_Or As System.Windows.Forms.Button
+    Friend WithEvents B_Handz As System.Windows.Forms.Button
+    Friend WithEvents B_Armh As System.Windows.Forms.Button
+    Friend WithEvents GB_zufrüh As System.Windows.Forms.GroupBox
+    Friend WithEvents B_aussen As System.Windows.Forms.Button
+    Friend WithEvents B_innen As System.Windows.Forms.Button
+    Friend WithEvents B_Form As System.Windows.Forms.Button
+    Friend WithEvents B_Aufg As System.Windows.Forms.Button
+End Class

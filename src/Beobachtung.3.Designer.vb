@@ -1,0 +1,57 @@
+Partial Class Beobachtung
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents B_Wgr As System.Windows.Forms.Button
+    Friend WithEvents GB_Str_Det1 As System.Windows.Forms.GroupBox
+    Friend WithEvents GB_Str_Det2 As System.Windows.Forms.GroupBox
+    Friend WithEvents GB_Zuordnung As System.Windows.Forms.GroupBox
+    Friend WithEvents RB_Beob_alle_KR As System.Windows.Forms.RadioButton
+    Friend WithEvents CB_Beob_AR_R As System.Windows.Forms.ComboBox
+    Friend WithEvents CB_Beob_AR_L As System.Windows.Forms.ComboBox
+    Friend WithEvents CB_Beob_HKR As System.Windows.Forms.ComboBox
+    Friend WithEvents RB_Beob_AR_R As System.Windows.Forms.RadioButton
+    Friend WithEvents RB_Beob_AR_L As System.Windows.Forms.RadioButton
+    Friend WithEvents RB_Beob_HKR As System.Windows.Forms.RadioButton
+    Friend WithEvents GB_NächstKampf As System.Windows.Forms.GroupBox
+    Friend WithEvents TB_SEK As System.Windows.Forms.TextBox
+    Friend WithEvents TB_MIN As System.Windows.Forms.TextBox
+    Friend WithEvents B_nächstK As System.Windows.Forms.Button
+    Friend WithEvents L_Zeit As System.Windows.Forms.Label
+    Friend WithEvents RB_SK As System.Windows.Forms.RadioButton
+    Friend WithEvents RB_NK As System.Windows.Forms.RadioButton
+    Friend WithEvents RB_LK As System.Windows.Forms.RadioButton
+    Friend WithEvents RB_Beob_beide_AR As System.Windows.Forms.RadioButton
+    Friend WithEvents L_Schwkgrad As System.Windows.Forms.Label
+    Friend WithEvents L_DP As System.Windows.Forms.Label
+    Friend WithEvents PB_Beob_Augen As System.Windows.Forms.PictureBox
+    Friend WithEvents PB_Beob_Bild As System.Windows.Forms.PictureBox
+    Friend WithEvents B_Hgr_N As System.Windows.Forms.Button
+    Friend WithEvents GB_Stopuhr As System.Windows.Forms.GroupBox
+    Friend WithEvents GB_Hgr_Zeit As System.Windows.Forms.GroupBox
+    Friend WithEvents B_Hgr_W As System.Windows.Forms.Button
+    Friend WithEvents B_Hgr_Y As System.Windows.Forms.Button
+    Friend WithEvents B_Hgr_K As System.Windows.Forms.Button
+    Friend WithEvents GB_Hz_Det As System.Windows.Forms.GroupBox
+    Friend WithEvents B_Hz_K As System.Windows.Forms.Button
+    Friend WithEvents B_Hz_Y As System.Windows.Forms.Button
+    Friend WithEvents B_Hz_W As System.Windows.Forms.Button
+    Friend WithEvents B_Hz_I As System.Windows.Forms.Button
+    Friend WithEvents B_Hz_IN As System.Windows.Forms.Button
+    Friend WithEvents B_Hz_AUS As System.Windows.Forms.Button
+    Friend WithEvents B_Hz_Kor As System.Windows.Forms.Button
+    Friend WithEvents B_Hz_WaI As System.Windows.Forms.Button
+    Friend WithEvents B_Hz_O As System.Windows.Forms.Button
+    Friend WithEvents B_Hz_ung As System.Windows.Forms.Button
+    Friend WithEvents B_Hz_T As System.Windows.Forms.Button
+    Friend WithEvents B_Hz_M As System.Windows.Forms.Button
+    Friend WithEvents B_Hz_Str As System.Windows.Forms.Button
+    Friend WithEvents B_Hz_Beh As System.Windows.Forms.Button
+    Friend WithEvents B_Hz_Unt As System.Windows.Forms.Button
+    Friend WithEvents B_Hz_Arzt As System.Windows.Forms.Button
+    Friend WithEvents B_Hz_Klord As System.Windows.Forms.Button
+    Friend WithEvents Button19 As System.Windows.Forms.Button
+    Friend WithEvents B_Hz_fehlt As System.Windows.Forms.Button
+    Friend WithEvents ChB_Video_Auswahl As System.Windows.Forms.CheckBox
+    Friend WithEvents TB_Bandzeit As System.Windows.Forms.TextBox
+    Friend WithEvents TB_Band As System.Windows.Forms.TextBox
+End Class

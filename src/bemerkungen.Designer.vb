@@ -1,0 +1,53 @@
+Partial Class Bemerkungen
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents B_Soft_Ändern As System.Windows.Forms.Button
+    Friend WithEvents B_Soft_OK As System.Windows.Forms.Button
+    Friend WithEvents B_Soft_Löschen As System.Windows.Forms.Button
+    Friend WithEvents TB_Soft_Text As System.Windows.Forms.TextBox
+    Friend WithEvents TB_Soft_KR As System.Windows.Forms.Label
+    Friend WithEvents B_Soft_Hinzu As System.Windows.Forms.Button
+    Friend WithEvents B_Soft_Entwurf As System.Windows.Forms.Button
+    Friend WithEvents GB_Soft_H As System.Windows.Forms.GroupBox
+    Friend WithEvents TB_Soft_Freitext As System.Windows.Forms.Label
+    Friend WithEvents GB_Soft_TF As System.Windows.Forms.GroupBox
+    Friend WithEvents GB_Soft_KL As System.Windows.Forms.GroupBox
+    Friend WithEvents GB_Soft_A As System.Windows.Forms.GroupBox
+    Friend WithEvents TB_Soft_A_2 As System.Windows.Forms.TextBox
+    Friend WithEvents ChB_Soft_A_2r As System.Windows.Forms.CheckBox
+    Friend WithEvents ChB_Soft_A_2g As System.Windows.Forms.CheckBox
+    Friend WithEvents TB_Soft_A_1 As System.Windows.Forms.TextBox
+    Friend WithEvents ChB_Soft_A_1r As System.Windows.Forms.CheckBox
+    Friend WithEvents ChB_Soft_A_1g As System.Windows.Forms.CheckBox
+    Friend WithEvents TB_Soft_TF_3 As System.Windows.Forms.TextBox
+    Friend WithEvents ChB_Soft_TF_3r As System.Windows.Forms.CheckBox
+    Friend WithEvents ChB_Soft_TF_3g As System.Windows.Forms.CheckBox
+    Friend WithEvents TB_Soft_TF_2 As System.Windows.Forms.TextBox
+    Friend WithEvents ChB_Soft_TF_2r As System.Windows.Forms.CheckBox
+    Friend WithEvents ChB_Soft_TF_2g As System.Windows.Forms.CheckBox
+    Friend WithEvents TB_Soft_TF_1 As System.Windows.Forms.TextBox
+    Friend WithEvents ChB_Soft_TF_1r As System.Windows.Forms.CheckBox
+    Friend WithEvents ChB_Soft_TF_1g As System.Windows.Forms.CheckBox
+    Friend WithEvents TB_Soft_H_4 As System.Windows.Forms.TextBox
+    Friend WithEvents ChB_Soft_H_4r As System.Windows.Forms.CheckBox
+    Friend WithEvents ChB_Soft_H_4g As System.Windows.Forms.CheckBox
+    Friend WithEvents TB_Soft_H_3 As System.Windows.Forms.TextBox
+    Friend WithEvents ChB_Soft_H_3r As System.Windows.Forms.CheckBox
+    Friend WithEvents ChB_Soft_H_3g As System.Windows.Forms.CheckBox
+    Friend WithEvents TB_Soft_H_2 As System.Windows.Forms.TextBox
+    Friend WithEvents ChB_Soft_H_2r As System.Windows.Forms.CheckBox
+    Friend WithEvents ChB_Soft_H_2g As System.Windows.Forms.CheckBox
+    Friend WithEvents TB_Soft_H_1 As System.Windows.Forms.TextBox
+    Friend WithEvents ChB_Soft_H_1r As System.Windows.Forms.CheckBox
+    Friend WithEvents ChB_Soft_H_1g As System.Windows.Forms.CheckBox
+    Friend WithEvents TB_Soft_KL_5 As System.Windows.Forms.TextBox
+    Friend WithEvents ChB_Soft_KL_5r As System.Windows.Forms.CheckBox
+    Friend WithEvents ChB_Soft_KL_5g As System.Windows.Forms.CheckBox
+    Friend WithEvents TB_Soft_KL_9 As System.Windows.Forms.TextBox
+    Friend WithEvents ChB_Soft_KL_9r As System.Windows.Forms.CheckBox
+    Friend WithEvents ChB_Soft_KL_9g As System.Windows.Forms.CheckBox
+    Friend WithEvents TB_Soft_KL_8 As System.Windows.Forms.TextBox
+    Friend WithEvents ChB_Soft_KL_8r As System.Windows.Forms.CheckBox
+    Friend WithEvents ChB_Soft_KL_8g As System.Windows.Forms.CheckBox
+    Friend WithEvents TB_Soft_KL_7 As System.Windows.Forms.TextBox
+End Class
