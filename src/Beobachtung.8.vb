@@ -50,89 +50,89 @@ Partial Public Class Beobachtung
         If VEinstellungen.ChB_Koka.Checked Or optionen.Chb_NoYuko.Checked = True Then
             ' Or binds looser than And, so this reads (N and Yw) or (N and Yr). The same grouping
             ' holds for every paired test in this method.
-            If Left(wahl1, 1) = "N" And Left(wahl2, 2) = "Yw" Or Left(wahl1, 1) = "N" And Left(wahl2, 2) = "Yr" Then set_fehler_type_for_all(W, NY, LF)
+            If Strings.Left(wahl1, 1) = "N" And Strings.Left(wahl2, 2) = "Yw" Or Strings.Left(wahl1, 1) = "N" And Strings.Left(wahl2, 2) = "Yr" Then set_fehler_type_for_all(W, NY, LF)
             ' The nested If grades YN only when Chb_NoYuko is checked, not when ChB_Koka alone is
             ' set.
-            If optionen.Chb_NoYuko.Checked Then If Left(wahl1, 2) = "Yw" And Left(wahl2, 1) = "N" Or Left(wahl1, 2) = "Yr" And Left(wahl2, 1) = "N" Then set_fehler_type_for_all(W, YN, LF)
+            If optionen.Chb_NoYuko.Checked Then If Strings.Left(wahl1, 2) = "Yw" And Strings.Left(wahl2, 1) = "N" Or Strings.Left(wahl1, 2) = "Yr" And Strings.Left(wahl2, 1) = "N" Then set_fehler_type_for_all(W, YN, LF)
             ' The grade depends on the options: LF with Chb_NoYuko, MF with ChB_Koka alone, and SF
             ' in the Else branch below.
-            If Left(wahl1, 1) = "N" And Left(wahl2, 2) = "Ww" Or Left(wahl1, 1) = "N" And Left(wahl2, 2) = "Wr" Then If optionen.Chb_NoYuko.Checked Then set_fehler_type_for_all(W, NW, LF) Else set_fehler_type_for_all(W, NW, MF)
-            If Left(wahl1, 2) = "Ww" And Left(wahl2, 1) = "N" Or Left(wahl1, 2) = "Wr" And Left(wahl2, 1) = "N" Then If optionen.Chb_NoYuko.Checked Then set_fehler_type_for_all(W, WN, LF) Else set_fehler_type_for_all(W, WN, MF)
+            If Strings.Left(wahl1, 1) = "N" And Strings.Left(wahl2, 2) = "Ww" Or Strings.Left(wahl1, 1) = "N" And Strings.Left(wahl2, 2) = "Wr" Then If optionen.Chb_NoYuko.Checked Then set_fehler_type_for_all(W, NW, LF) Else set_fehler_type_for_all(W, NW, MF)
+            If Strings.Left(wahl1, 2) = "Ww" And Strings.Left(wahl2, 1) = "N" Or Strings.Left(wahl1, 2) = "Wr" And Strings.Left(wahl2, 1) = "N" Then If optionen.Chb_NoYuko.Checked Then set_fehler_type_for_all(W, WN, LF) Else set_fehler_type_for_all(W, WN, MF)
 
 
         Else
             ' wahl1 must equal "N" exactly, whereas the other tests look only at the first
             ' character, so an "N" with a suffix is not graded as NK.
-            If wahl1 = "N" And Left(wahl2, 1) = "K" Then set_fehler_type_for_all(W, NK, LF)
+            If wahl1 = "N" And Strings.Left(wahl2, 1) = "K" Then set_fehler_type_for_all(W, NK, LF)
             ' wahl2 must equal "N" exactly here, for the same reason as the NK test above.
-            If Left(wahl1, 1) = "K" And wahl2 = "N" Then set_fehler_type_for_all(W, KN, LF)
+            If Strings.Left(wahl1, 1) = "K" And wahl2 = "N" Then set_fehler_type_for_all(W, KN, LF)
 
             ' KY needs both entries in the same colour letter. Mixed colours fall through to the
             ' KAESHI check further down.
-            If Left(wahl1, 2) = "Kw" And Left(wahl2, 2) = "Yw" Or Left(wahl1, 2) = "Kr" And Left(wahl2, 2) = "Yr" Then set_fehler_type_for_all(W, KY, LF)
-            If Left(wahl1, 2) = "Yw" And Left(wahl2, 2) = "Kw" Or Left(wahl1, 2) = "Yr" And Left(wahl2, 2) = "Kr" Then set_fehler_type_for_all(W, YK, LF)
-            If Left(wahl1, 1) = "N" And Left(wahl2, 2) = "Yw" Or Left(wahl1, 1) = "N" And Left(wahl2, 2) = "Yr" Then set_fehler_type_for_all(W, NY, MF)
-            If Left(wahl1, 2) = "Yw" And Left(wahl2, 1) = "N" Or Left(wahl1, 2) = "Yr" And Left(wahl2, 1) = "N" Then set_fehler_type_for_all(W, YN, MF)
+            If Strings.Left(wahl1, 2) = "Kw" And Strings.Left(wahl2, 2) = "Yw" Or Strings.Left(wahl1, 2) = "Kr" And Strings.Left(wahl2, 2) = "Yr" Then set_fehler_type_for_all(W, KY, LF)
+            If Strings.Left(wahl1, 2) = "Yw" And Strings.Left(wahl2, 2) = "Kw" Or Strings.Left(wahl1, 2) = "Yr" And Strings.Left(wahl2, 2) = "Kr" Then set_fehler_type_for_all(W, YK, LF)
+            If Strings.Left(wahl1, 1) = "N" And Strings.Left(wahl2, 2) = "Yw" Or Strings.Left(wahl1, 1) = "N" And Strings.Left(wahl2, 2) = "Yr" Then set_fehler_type_for_all(W, NY, MF)
+            If Strings.Left(wahl1, 2) = "Yw" And Strings.Left(wahl2, 1) = "N" Or Strings.Left(wahl1, 2) = "Yr" And Strings.Left(wahl2, 1) = "N" Then set_fehler_type_for_all(W, YN, MF)
 
-            If Left(wahl1, 2) = "Kw" And Left(wahl2, 2) = "Ww" Or Left(wahl1, 2) = "Kr" And Left(wahl2, 2) = "Wr" Then set_fehler_type_for_all(W, KW, MF)
-            If Left(wahl1, 2) = "Ww" And Left(wahl2, 2) = "Kw" Or Left(wahl1, 2) = "Wr" And Left(wahl2, 2) = "Kr" Then set_fehler_type_for_all(W, WK, MF)
+            If Strings.Left(wahl1, 2) = "Kw" And Strings.Left(wahl2, 2) = "Ww" Or Strings.Left(wahl1, 2) = "Kr" And Strings.Left(wahl2, 2) = "Wr" Then set_fehler_type_for_all(W, KW, MF)
+            If Strings.Left(wahl1, 2) = "Ww" And Strings.Left(wahl2, 2) = "Kw" Or Strings.Left(wahl1, 2) = "Wr" And Strings.Left(wahl2, 2) = "Kr" Then set_fehler_type_for_all(W, WK, MF)
 
-            If Left(wahl1, 1) = "N" And Left(wahl2, 2) = "Ww" Or Left(wahl1, 1) = "N" And Left(wahl2, 2) = "Wr" Then set_fehler_type_for_all(W, NW, SF)
-            If Left(wahl1, 2) = "Ww" And Left(wahl2, 1) = "N" Or Left(wahl1, 2) = "Wr" And Left(wahl2, 1) = "N" Then set_fehler_type_for_all(W, WN, SF)
+            If Strings.Left(wahl1, 1) = "N" And Strings.Left(wahl2, 2) = "Ww" Or Strings.Left(wahl1, 1) = "N" And Strings.Left(wahl2, 2) = "Wr" Then set_fehler_type_for_all(W, NW, SF)
+            If Strings.Left(wahl1, 2) = "Ww" And Strings.Left(wahl2, 1) = "N" Or Strings.Left(wahl1, 2) = "Wr" And Strings.Left(wahl2, 1) = "N" Then set_fehler_type_for_all(W, WN, SF)
 
-            If Left(wahl1, 2) = "Kw" And Left(wahl2, 2) = "Iw" Or Left(wahl1, 2) = "Kr" And Left(wahl2, 2) = "Ir" Then set_fehler_type_for_all(W, KI, SF)
-            If Left(wahl1, 2) = "Iw" And Left(wahl2, 2) = "Kw" Or Left(wahl1, 2) = "Ir" And Left(wahl2, 2) = "Kr" Then set_fehler_type_for_all(W, IK, SF)
+            If Strings.Left(wahl1, 2) = "Kw" And Strings.Left(wahl2, 2) = "Iw" Or Strings.Left(wahl1, 2) = "Kr" And Strings.Left(wahl2, 2) = "Ir" Then set_fehler_type_for_all(W, KI, SF)
+            If Strings.Left(wahl1, 2) = "Iw" And Strings.Left(wahl2, 2) = "Kw" Or Strings.Left(wahl1, 2) = "Ir" And Strings.Left(wahl2, 2) = "Kr" Then set_fehler_type_for_all(W, IK, SF)
         End If
 
         ' These pairs are graded under every option setting, outside the option branch above.
-        If Left(wahl1, 2) = "Yw" And Left(wahl2, 2) = "Ww" Or Left(wahl1, 2) = "Yr" And Left(wahl2, 2) = "Wr" Then set_fehler_type_for_all(W, YW, LF)
-        If Left(wahl1, 2) = "Ww" And Left(wahl2, 2) = "Yw" Or Left(wahl1, 2) = "Wr" And Left(wahl2, 2) = "Yr" Then set_fehler_type_for_all(W, WY, LF)
+        If Strings.Left(wahl1, 2) = "Yw" And Strings.Left(wahl2, 2) = "Ww" Or Strings.Left(wahl1, 2) = "Yr" And Strings.Left(wahl2, 2) = "Wr" Then set_fehler_type_for_all(W, YW, LF)
+        If Strings.Left(wahl1, 2) = "Ww" And Strings.Left(wahl2, 2) = "Yw" Or Strings.Left(wahl1, 2) = "Wr" And Strings.Left(wahl2, 2) = "Yr" Then set_fehler_type_for_all(W, WY, LF)
 
-        If Left(wahl1, 2) = "Iw" And Left(wahl2, 2) = "Ww" Or Left(wahl1, 2) = "Ir" And Left(wahl2, 2) = "Wr" Then set_fehler_type_for_all(W, IW, LF)
-        If Left(wahl1, 2) = "Ww" And Left(wahl2, 2) = "Iw" Or Left(wahl1, 2) = "Wr" And Left(wahl2, 2) = "Ir" Then set_fehler_type_for_all(W, WI, LF)
+        If Strings.Left(wahl1, 2) = "Iw" And Strings.Left(wahl2, 2) = "Ww" Or Strings.Left(wahl1, 2) = "Ir" And Strings.Left(wahl2, 2) = "Wr" Then set_fehler_type_for_all(W, IW, LF)
+        If Strings.Left(wahl1, 2) = "Ww" And Strings.Left(wahl2, 2) = "Iw" Or Strings.Left(wahl1, 2) = "Wr" And Strings.Left(wahl2, 2) = "Ir" Then set_fehler_type_for_all(W, WI, LF)
 
-        If Left(wahl1, 2) = "Yw" And Left(wahl2, 2) = "Iw" Or Left(wahl1, 2) = "Yr" And Left(wahl2, 2) = "Ir" Then set_fehler_type_for_all(W, YI, MF)
-        If Left(wahl1, 2) = "Iw" And Left(wahl2, 2) = "Yw" Or Left(wahl1, 2) = "Ir" And Left(wahl2, 2) = "Yr" Then set_fehler_type_for_all(W, IY, MF)
+        If Strings.Left(wahl1, 2) = "Yw" And Strings.Left(wahl2, 2) = "Iw" Or Strings.Left(wahl1, 2) = "Yr" And Strings.Left(wahl2, 2) = "Ir" Then set_fehler_type_for_all(W, YI, MF)
+        If Strings.Left(wahl1, 2) = "Iw" And Strings.Left(wahl2, 2) = "Yw" Or Strings.Left(wahl1, 2) = "Ir" And Strings.Left(wahl2, 2) = "Yr" Then set_fehler_type_for_all(W, IY, MF)
 
 
         ' This applies under every option setting; only the grade changes, MF with Chb_NoYuko and
         ' SF otherwise.
-        If Left(wahl1, 1) = "N" And Left(wahl2, 2) = "Iw" Or Left(wahl1, 1) = "N" And Left(wahl2, 2) = "Ir" Then If optionen.Chb_NoYuko.Checked Then set_fehler_type_for_all(W, NI, MF) Else set_fehler_type_for_all(W, NI, SF)
-        If Left(wahl1, 2) = "Iw" And Left(wahl2, 1) = "N" Or Left(wahl1, 2) = "Ir" And Left(wahl2, 1) = "N" Then If optionen.Chb_NoYuko.Checked Then set_fehler_type_for_all(W, INi, MF) Else set_fehler_type_for_all(W, INi, SF)
+        If Strings.Left(wahl1, 1) = "N" And Strings.Left(wahl2, 2) = "Iw" Or Strings.Left(wahl1, 1) = "N" And Strings.Left(wahl2, 2) = "Ir" Then If optionen.Chb_NoYuko.Checked Then set_fehler_type_for_all(W, NI, MF) Else set_fehler_type_for_all(W, NI, SF)
+        If Strings.Left(wahl1, 2) = "Iw" And Strings.Left(wahl2, 1) = "N" Or Strings.Left(wahl1, 2) = "Ir" And Strings.Left(wahl2, 1) = "N" Then If optionen.Chb_NoYuko.Checked Then set_fehler_type_for_all(W, INi, MF) Else set_fehler_type_for_all(W, INi, SF)
 
-        If (Left(wahl1, 1) = "K" Or Left(wahl1, 1) = "Y" Or Left(wahl1, 1) = "W" Or Left(wahl1, 1) = "I") And (Left(wahl2, 1) = "K" Or Left(wahl2, 1) = "Y" Or Left(wahl2, 1) = "W" Or Left(wahl2, 1) = "I") Then If Right(wahl1, 1) <> Right(wahl2, 1) Then set_fehler_type_for_all(W, KAESHI, SF)
+        If (Strings.Left(wahl1, 1) = "K" Or Strings.Left(wahl1, 1) = "Y" Or Strings.Left(wahl1, 1) = "W" Or Strings.Left(wahl1, 1) = "I") And (Strings.Left(wahl2, 1) = "K" Or Strings.Left(wahl2, 1) = "Y" Or Strings.Left(wahl2, 1) = "W" Or Strings.Left(wahl2, 1) = "I") Then If Strings.Right(wahl1, 1) <> Strings.Right(wahl2, 1) Then set_fehler_type_for_all(W, KAESHI, SF)
 
         ' V and S are interchangeable here because only the text from the second character on is
         ' compared. "V1" against "S1" records nothing, while "V1" against "V2" records SwSr with
         ' MF.
-        If (Left(wahl1, 1) = "V" Or Left(wahl1, 1) = "S") And (Left(wahl2, 1) = "V" Or Left(wahl2, 1) = "S") Then
+        If (Strings.Left(wahl1, 1) = "V" Or Strings.Left(wahl1, 1) = "S") And (Strings.Left(wahl2, 1) = "V" Or Strings.Left(wahl2, 1) = "S") Then
             If Mid(wahl1, 2) <> Mid(wahl2, 2) Then set_fehler_type_for_all(ST, SwSr, MF)
         End If
         ' Two H entries count as different only when their last characters differ.
-        If Left(wahl1, 1) = "H" And Left(wahl2, 1) = "H" Then
-            If Right(wahl1, 1) <> Right(wahl2, 1) Then set_fehler_type_for_all(ST, SONSF, SF)
+        If Strings.Left(wahl1, 1) = "H" And Strings.Left(wahl2, 1) = "H" Then
+            If Strings.Right(wahl1, 1) <> Strings.Right(wahl2, 1) Then set_fehler_type_for_all(ST, SONSF, SF)
         End If
         ' Only the four H/N, N/H, V-S/N and N/V-S pairs call typbestimmung, each after its grading
         ' is recorded.
-        If Left(wahl1, 1) = "H" And Left(wahl2, 1) = "N" Then
+        If Strings.Left(wahl1, 1) = "H" And Strings.Left(wahl2, 1) = "N" Then
             set_fehler_type_for_all(ST, HN, SF)
             typbestimmung()
         End If
-        If Left(wahl1, 1) = "N" And Left(wahl2, 1) = "H" Then
+        If Strings.Left(wahl1, 1) = "N" And Strings.Left(wahl2, 1) = "H" Then
             set_fehler_type_for_all(ST, NH, SF)
             typbestimmung()
         End If
-        If (Left(wahl1, 1) = "V" And Left(wahl2, 1) = "N") Or (Left(wahl1, 1) = "S" And Left(wahl2, 1) = "N") Then
+        If (Strings.Left(wahl1, 1) = "V" And Strings.Left(wahl2, 1) = "N") Or (Strings.Left(wahl1, 1) = "S" And Strings.Left(wahl2, 1) = "N") Then
             set_fehler_type_for_all(ST, SN, LF)
             typbestimmung()
         End If
-        If (Left(wahl1, 1) = "N" And Left(wahl2, 1) = "V") Or (Left(wahl1, 1) = "N" And Left(wahl2, 1) = "S") Then
+        If (Strings.Left(wahl1, 1) = "N" And Strings.Left(wahl2, 1) = "V") Or (Strings.Left(wahl1, 1) = "N" And Strings.Left(wahl2, 1) = "S") Then
             set_fehler_type_for_all(ST, NS, LF)
             typbestimmung()
         End If
 
         'Hemmung
-        If Left(wahl1, 2) = "Hz" Then
+        If Strings.Left(wahl1, 2) = "Hz" Then
             ' This runs after the Green marking at the top, so an Hz entry turns an approved cell
             ' red again. Farbe_AK is indexed (Aktion, column), while FB is indexed (Kampf(0),
             ' column, Aktion).
