@@ -1,0 +1,18 @@
+#!/bin/bash
+# Builds the program and the tests, then runs the tests under Mono (with a virtual display when none is set).
+set -e
+cd "$(dirname "$0")/.."
+dotnet build tests/KRGD23.Tests/KRGD23.Tests.vbproj -nologo -v q
+RUNNER=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe)
+export MONO_IOMAP=all
+cd tests/KRGD23.Tests/bin/Debug/net48
+CMD="mono $RUNNER KRGD23.Tests.dll -noshadow -parallel none -xml /tmp/krgd-tests.xml"
+set +e
+if [ -z "$DISPLAY" ]; then xvfb-run -a -s "-screen 0 1280x1024x24" $CMD; else $CMD; fi
+RC=$?
+python3 - <<'PY'
+import xml.etree.ElementTree as ET
+a = ET.parse('/tmp/krgd-tests.xml').getroot().find('assembly')
+print(f"{a.get('passed')} passed, {a.get('failed')} failed, {a.get('skipped')} skipped")
+PY
+exit $RC
