@@ -33,6 +33,17 @@ Partial Public Class Beobachtung
         RB_Beob_HKR.Checked = True
     End Sub
     ''' <summary>
+    ''' Confirms the previewed call: it is stored and counted for the referees chosen, then the next
+    ''' action starts, in the same order as the FALSCH branches.
+    ''' </summary>
+    Private Sub B_OK_Beob_Click(sender As Object, e As EventArgs) Handles B_OK_Beob.Click
+        positionsbestimmung()
+        auswertung()
+        fortsetzung()
+        zuweisung1()
+        OK_Prozedur()
+    End Sub
+    ''' <summary>
     ''' Maps the three combo selections to counter indices: main referee 1 to 8, either assistant 9
     ''' to 16, by the same name order A to H. A box matching no name leaves its index at its
     ''' previous value.
@@ -130,6 +141,65 @@ Partial Public Class Beobachtung
                 set_fehler_type(aktion_type, fehlerType, HKR, fehlerSchwere)
                 set_fehler_type(aktion_type, fehlerType, ARL, fehlerSchwere)
                 set_fehler_type(aktion_type, fehlerType, ARR, fehlerSchwere)
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' Counts the detail of an H/N, N/H, V-S/N or N/V-S call in its sub-counter, for the referees
+    ''' KR_Wahl charges. The detail follows the H, V or S code after a space, e.g. "Hw (Kawa)=N" or
+    ''' "N=Sr (Griff)". A detail not listed counts in no sub-counter. rem_fehler takes the same
+    ''' sub-counters back.
+    ''' </summary>
+    Private Sub typbestimmung()
+        Dim zusatz As String
+        If Strings.Left(wahl1, 1) = "N" Then zusatz = Mid(wahl2, 4) Else zusatz = Mid(wahl1, 4)
+
+        If Strings.Left(wahl1, 1) = "H" Then
+            If zusatz = "(Div)" Then set_typ_for_all(HN_Div)
+            If zusatz = "(Kawa)" Then set_typ_for_all(HN_Kawa)
+            If zusatz = "(Unsp)" Then set_typ_for_all(HN_Unsp)
+            If zusatz = "(sonst)" Or zusatz = "(Gr.u.G.)" Or zusatz = "(Judogi)" Then set_typ_for_all(HN_SON)
+        ElseIf Strings.Left(wahl2, 1) = "H" Then
+            If zusatz = "(Div)" Then set_typ_for_all(NH_Div)
+            If zusatz = "(Kawa)" Then set_typ_for_all(NH_Kawa)
+            If zusatz = "(Unsp)" Then set_typ_for_all(NH_Unsp)
+            If zusatz = "(sonst)" Or zusatz = "(Gr.u.G.)" Or zusatz = "(Judogi)" Then set_typ_for_all(NH_SON)
+        ElseIf Strings.Left(wahl1, 1) = "N" Then
+            If zusatz = "(FA)" Then set_typ_for_all(NS_FA)
+            If zusatz = "(Def)" Then set_typ_for_all(NS_Def)
+            If zusatz = "(Rol)" Then set_typ_for_all(NS_Rol)
+            If zusatz = "(MR)" Then set_typ_for_all(NS_MR)
+            If zusatz = "(Griff)" Then set_typ_for_all(NS_Griff)
+            If zusatz = "(sonst)" Then set_typ_for_all(NS_SON)
+        Else
+            If zusatz = "(FA)" Then set_typ_for_all(SN_FA)
+            If zusatz = "(Def)" Then set_typ_for_all(SN_Def)
+            If zusatz = "(Rol)" Then set_typ_for_all(SN_Rol)
+            If zusatz = "(MR)" Then set_typ_for_all(SN_MR)
+            If zusatz = "(Griff)" Then set_typ_for_all(SN_Griff)
+            If zusatz = "(sonst)" Then set_typ_for_all(SN_SON)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Raises one sub-counter for the referees KR_Wahl picks, in the same cases as
+    ''' set_fehler_type_for_all.
+    ''' </summary>
+    Private Sub set_typ_for_all(ByRef typ() As Integer)
+        Select Case KR_Wahl
+            Case 1
+                typ(HKR) += 1
+            Case 2
+                typ(ARL) += 1
+            Case 3
+                typ(ARR) += 1
+            Case 4
+                typ(ARL) += 1
+                typ(ARR) += 1
+            Case 5
+                typ(HKR) += 1
+                typ(ARL) += 1
+                typ(ARR) += 1
         End Select
     End Sub
 

@@ -554,10 +554,10 @@ Partial Public Class Beobachtung
     End Sub
     Private Sub B_def_Click(sender As Object, e As EventArgs) Handles B_def.Click
         If (wahl1 = "Hz" Or wahl1 = "Vw" Or wahl1 = "Vr" Or wahl1 = "Sw" Or wahl1 = "Sr" Or wahl1 = "Hw" Or wahl1 = "Hr") And wahl2 = "" Then
-            wahl1 = wahl1 & " (def)"
+            wahl1 = wahl1 & " (Def)"
         End If
         If wahl2 = "Hz" Or wahl2 = "Vw" Or wahl2 = "Vr" Or wahl2 = "Sw" Or wahl2 = "Sr" Or wahl2 = "Hw" Or wahl2 = "Hr" Then
-            wahl2 = wahl2 & " (def)"
+            wahl2 = wahl2 & " (Def)"
         End If
         wahl = wahl1 & bemerkung1 & falsch & wahl2 & bemerkung2
         TB_Vorschau.Text = wahl

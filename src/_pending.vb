@@ -3,10 +3,6 @@ Partial Public Class OOexport
     Public Sub exportieren()
     End Sub
 End Class
-Partial Public Class Beobachtung
-    Private Sub typbestimmung()
-    End Sub
-End Class
 Public Class createlists
     Inherits Form
 End Class
