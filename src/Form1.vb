@@ -25,7 +25,7 @@ Public Class Form1
         ' copy takes the highest number found plus one, so gaps left by closed copies are not
         ' reused. For example, titles "1| ..." and "3| ..." give 4.
         For Each p As Process In Process.GetProcessesByName(IO.Path.GetFileNameWithoutExtension(Application.ExecutablePath))
-            If p.MainWindowTitle <> "" Then
+            If p.MainWindowTitle.Contains("|") Then
                 sonantzeigeerg = p.MainWindowTitle.Remove(p.MainWindowTitle.IndexOf("|"))
                 ' The title prefix is a string and is compared with an integer here, so the
                 ' comparison is numeric.
