@@ -455,17 +455,17 @@ Partial Public Class Beobachtung
         Aktion_alt = Aktion
 
         ' Characters 9 to 11 of the name pick the referee: "TB_aktK_ARL_A3" gives "ARL". Column c
-        ' is 1 for HKR, 2 for ARR and 3 for ARL, the same column order BEOB, FB and ZFB use.
+        ' is 1 for HKR, 2 for ARL and 3 for ARR, the same column order BEOB, FB and ZFB use.
         Dim nam As String = sender.Name.Remove(0, 8).Remove(3)
         Dim c As Integer
         If nam = "HKR" Then
             c = 1
             RB_Beob_HKR.Checked = True
         ElseIf nam = "ARR" Then
-            c = 2
+            c = 3
             RB_Beob_AR_R.Checked = True
         ElseIf nam = "ARL" Then
-            c = 3
+            c = 2
             RB_Beob_AR_L.Checked = True
         End If
 

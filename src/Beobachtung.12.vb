@@ -38,7 +38,7 @@ Partial Public Class Beobachtung
         ElseIf krint = 2 Then
             ' Seats 2 and 3 share slots 9 to 16, so the same letter read from BEOB_ARR or BEOB_ARL
             ' lowers the same counters. Example: "C" gives slot 11 either way.
-            Select Case BEOB_ARR(Kampf(0))
+            Select Case BEOB_ARL(Kampf(0))
                 Case "A"
                     toridint = 9
                 Case "B"
@@ -59,7 +59,7 @@ Partial Public Class Beobachtung
         ElseIf krint = 3 Then
             ' Same mapping as seat 2. Changing one of the two tables without the other would send
             ' the seats to different slots.
-            Select Case BEOB_ARL(Kampf(0))
+            Select Case BEOB_ARR(Kampf(0))
                 Case "A"
                     toridint = 9
                 Case "B"

@@ -51,9 +51,7 @@ Partial Public Class Beobachtung
             ' Or binds looser than And, so this reads (N and Yw) or (N and Yr). The same grouping
             ' holds for every paired test in this method.
             If Strings.Left(wahl1, 1) = "N" And Strings.Left(wahl2, 2) = "Yw" Or Strings.Left(wahl1, 1) = "N" And Strings.Left(wahl2, 2) = "Yr" Then set_fehler_type_for_all(W, NY, LF)
-            ' The nested If grades YN only when Chb_NoYuko is checked, not when ChB_Koka alone is
-            ' set.
-            If optionen.Chb_NoYuko.Checked Then If Strings.Left(wahl1, 2) = "Yw" And Strings.Left(wahl2, 1) = "N" Or Strings.Left(wahl1, 2) = "Yr" And Strings.Left(wahl2, 1) = "N" Then set_fehler_type_for_all(W, YN, LF)
+            If Strings.Left(wahl1, 2) = "Yw" And Strings.Left(wahl2, 1) = "N" Or Strings.Left(wahl1, 2) = "Yr" And Strings.Left(wahl2, 1) = "N" Then set_fehler_type_for_all(W, YN, LF)
             ' The grade depends on the options: LF with Chb_NoYuko, MF with ChB_Koka alone, and SF
             ' in the Else branch below.
             If Strings.Left(wahl1, 1) = "N" And Strings.Left(wahl2, 2) = "Ww" Or Strings.Left(wahl1, 1) = "N" And Strings.Left(wahl2, 2) = "Wr" Then If optionen.Chb_NoYuko.Checked Then set_fehler_type_for_all(W, NW, LF) Else set_fehler_type_for_all(W, NW, MF)

@@ -59,6 +59,7 @@ Partial Public Class Beobachtung
                     Kampf(i) = 1
                 Next
                 Aktion = 1 'Hilfsvariable um Aktionen zu zählen
+                Aktion_alt = 1
             End If
 
             ' Empty names are skipped. All three lists get the same names in the same order, so
@@ -97,6 +98,11 @@ Partial Public Class Beobachtung
                 CB_Beob_HKR.Items.Add(VEinstellungen.G)
                 CB_Beob_AR_L.Items.Add(VEinstellungen.G)
                 CB_Beob_AR_R.Items.Add(VEinstellungen.G)
+            End If
+            If VEinstellungen.H <> "" Then
+                CB_Beob_HKR.Items.Add(VEinstellungen.H)
+                CB_Beob_AR_L.Items.Add(VEinstellungen.H)
+                CB_Beob_AR_R.Items.Add(VEinstellungen.H)
             End If
 
             start_Form5 = True
