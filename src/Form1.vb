@@ -21,11 +21,11 @@ Public Class Form1
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim sonantzeige As Integer = 1
         Dim sonantzeigeerg As String
-        ' Every running copy of this program whose window has a title adds to the count. The new
+        ' Every running copy of this program whose window title holds a "|" adds to the count. The new
         ' copy takes the highest number found plus one, so gaps left by closed copies are not
         ' reused. For example, titles "1| ..." and "3| ..." give 4.
         For Each p As Process In Process.GetProcessesByName(IO.Path.GetFileNameWithoutExtension(Application.ExecutablePath))
-            If p.MainWindowTitle.Contains("|") Then
+            If InStr(p.MainWindowTitle, "|") > 0 Then
                 sonantzeigeerg = p.MainWindowTitle.Remove(p.MainWindowTitle.IndexOf("|"))
                 ' The title prefix is a string and is compared with an integer here, so the
                 ' comparison is numeric.
