@@ -7,9 +7,6 @@ Partial Public Class Beobachtung
     Private Sub typbestimmung()
     End Sub
 End Class
-Public Class createlists
-    Inherits Form
-End Class
 Public Class open
     Inherits Form
 End Class
