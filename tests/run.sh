@@ -4,15 +4,15 @@ set -e
 cd "$(dirname "$0")/.."
 dotnet build tests/KRGD23.Tests/KRGD23.Tests.vbproj -nologo -v q
 RUNNER=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe)
-export MONO_IOMAP=all
+export MONO_IOMAP=all XML=/tmp/krgd-tests-$$.xml
 cd tests/KRGD23.Tests/bin/Debug/net48
-CMD="mono $RUNNER KRGD23.Tests.dll -noshadow -parallel none -xml /tmp/krgd-tests.xml"
+CMD="mono $RUNNER KRGD23.Tests.dll -noshadow -parallel none -xml $XML"
 set +e
 if [ -z "$DISPLAY" ]; then xvfb-run -a -s "-screen 0 1280x1024x24" $CMD; else $CMD; fi
 RC=$?
 python3 - <<'PY'
-import xml.etree.ElementTree as ET
-a = ET.parse('/tmp/krgd-tests.xml').getroot().find('assembly')
+import os, xml.etree.ElementTree as ET
+a = ET.parse(os.environ['XML']).getroot().find('assembly')
 print(f"{a.get('passed')} passed, {a.get('failed')} failed, {a.get('skipped')} skipped")
 PY
 exit $RC
