@@ -3,9 +3,6 @@ Partial Public Class OOexport
     Public Sub exportieren()
     End Sub
 End Class
-Public Class createlists
-    Inherits Form
-End Class
 Public Class open
     Inherits Form
 End Class
