@@ -23,6 +23,7 @@ Public Class BeobachtungTests
     Public Sub KampfMitDreiKRWirdAufgenommenBestaetigtUndGesichert()
         Dim ablage = Path.Combine(Path.GetTempPath(), "krgd-beob-" & Guid.NewGuid().ToString("N")) & Path.DirectorySeparatorChar
         Directory.CreateDirectory(ablage)
+        Dim altePfad = MyProject.Forms.Form1.savepfad
         MyProject.Forms.Form1.savepfad = ablage
         Dim b = Bereit(MyProject.Forms.Beobachtung)
         ' Action 1 right for each referee, action 2 wrong with a detail, action 3 a Shido (both assistants at once).
@@ -48,6 +49,7 @@ Public Class BeobachtungTests
         Assert.Equal({"A", "B", "C", "00:03"}, {b.BEOB_HKR(1), b.BEOB_ARL(1), b.BEOB_ARR(1), b.KAMPFZEIT(1)})
         Assert.True(File.Exists(ablage & "autosave_2024_DEM_Maenner_M1_Beob_Otto-" & MyProject.Forms.Form1.offen & ".krs"))
         Directory.Delete(ablage, True)
+        MyProject.Forms.Form1.savepfad = altePfad
     End Sub
 
     <Fact>
