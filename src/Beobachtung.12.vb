@@ -10,6 +10,9 @@ Partial Public Class Beobachtung
         ' tor starts as the input so that an unmatched code in the checked branch is returned as
         ' is. Every handled case clears it.
         Dim tor As String = fehler
+        ' The buttons record a detail after its code, "Hr (Kawa)=N" or "N=Sw (Griff)"; the cases
+        ' below read it at the end without a space: "Hr=N(Kawa)", "N=Sw(Griff)".
+        fehler = System.Text.RegularExpressions.Regex.Replace(fehler, "^(\w+) (\(.*\))=(.*)$", "$1=$3$2").Replace(" (", "(")
         ' Declared as String, so 0 and the slot numbers below are stored as text and turned back
         ' into Integer wherever toridint indexes an array, which relies on Option Strict Off. If
         ' krint is not 1 to 3, or the stored letter is not A to H, it stays 0 and slot 0 of every
@@ -166,8 +169,7 @@ Partial Public Class Beobachtung
                     W(toridint) -= 1
                     tor = ""
                 ' Only the first four characters decide this case, and Mid(fehler, 5) is the rest
-                ' from the fifth character on. Example: "Hr=N(Kawa)" gives "(Kawa)". The suffix
-                ' has to follow directly, with no space, or it matches none of the sub-counters.
+                ' from the fifth character on. Example: "Hr=N(Kawa)" gives "(Kawa)".
                 Case Strings.Left(fehler, 4) = "Hr=N" Or Strings.Left(fehler, 4) = "Hw=N"
                     ' A suffix not listed here lowers no sub-counter, but HN and the three totals
                     ' below still drop.

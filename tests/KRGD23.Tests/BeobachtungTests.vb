@@ -77,12 +77,17 @@ Public Class BeobachtungTests
         yuko.Checked = False
         Dim b = Bereit(New Beobachtung)
         Try
+            Klick(b.B_Hw, b.B_Kawa, b.B_FALSCH_Beob, b.B_N, b.B_OK_Beob)
             b.RB_Beob_AR_L.Checked = True : Klick(b.B_Yw, b.B_FALSCH_Beob, b.B_N, b.B_OK_Beob)
             b.RB_Beob_AR_R.Checked = True : Klick(b.B_Ww, b.B_OK_Beob)
             Assert.Equal({1, 1, 1}, {b.YN(10), b.LF(10), b.W(10)})
+            Assert.Equal({1, 1}, {b.HN(1), b.HN_Kawa(1)})
 
-            GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(b.TB_aktK_ARL_A1, {EventArgs.Empty})
+            Dim onClick = GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance)
+            onClick.Invoke(b.TB_aktK_ARL_A1, {EventArgs.Empty})
+            onClick.Invoke(b.TB_aktK_HKR_A1, {EventArgs.Empty})
             Assert.Equal({0, 0, 0}, {b.YN(10), b.LF(10), b.W(10)})
+            Assert.Equal({0, 0}, {b.HN(1), b.HN_Kawa(1)})
             Assert.Equal({"", "Ww"}, {b.TB_aktK_ARL_A1.Text, b.TB_aktK_ARR_A1.Text})
         Finally
             b.Dispose()
