@@ -91,5 +91,9 @@ Partial Public Class Auswertung
         aktualisieren()
     End Sub
 
+    Private Sub B_Bemerk_KR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Bemerk_KR.Click
+        Bemerkungen.Show()
+    End Sub
+
 
 End Class

@@ -6,7 +6,7 @@ Partial Public Class Bemerkungen
     ''' position need not equal the slot number, and soft_kr_bestimmung matches by text rather than
     ''' by index.
     ''' </summary>
-    Private Sub Form6_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form6_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The value of Form1.offen is put in front of the caption text.
         Me.Text = Form1.offen.ToString & "| Eingabemaske für das Fazit jeder individuellen KR-Beobachtung"
         ' The group box is hidden when the dialog opens.

@@ -43,7 +43,7 @@ Public Class VEinstellungen
         ' A Date that was never set is below the picker's MinDate. The earlier values are
         ' therefore only restored after a previous confirm.
         If DATUM >= DTP_Veran.MinDate Then
-            DTP_Veran.Text = DATUM
+            DTP_Veran.Value = DATUM
             ChB_Koka.Checked = koka
             CB_VArt.Text = Veran_M
             CB_VKlasse.Text = Veran_A

@@ -3,9 +3,3 @@ Partial Public Class OOexport
     Public Sub exportieren()
     End Sub
 End Class
-Public Class open
-    Inherits Form
-End Class
-Public Class Copyright
-    Inherits Form
-End Class

@@ -95,8 +95,8 @@ Public Class speicher
         xmlBeob.AppendChild(xmlBeobNode)
 
         xmlDatumAttr = xmlBeob.CreateAttribute("datum")
-        ' This text is converted back to a date when loading, in laden, using the current culture.
-        xmlDatumAttr.Value = VEinstellungen.DATUM.ToString
+        ' Written in the sortable ISO form (2024-03-14T00:00:00), which laden parses under any culture.
+        xmlDatumAttr.Value = VEinstellungen.DATUM.ToString("s")
         xmlBeobNode.Attributes.Append(xmlDatumAttr)
         xmlVeranstaltungAttr = xmlBeob.CreateAttribute("Veranstaltung")
         xmlVeranstaltungAttr.Value = VEinstellungen.Veranstaltung
@@ -1504,9 +1504,8 @@ Public Class speicher
         xmlBeob.Load(Dateiname2)
 
         xmlNode = xmlBeob.DocumentElement
-        ' datum was written with DATUM.ToString under the current culture and is converted back
-        ' the same way here. A file therefore has to be read under a date format that can parse
-        ' what was written.
+        ' datum is converted under the current culture: the ISO form speichern writes parses under
+        ' every culture, older files written in the culture's own format parse under that culture.
         VEinstellungen.DATUM = xmlNode.Attributes.GetNamedItem("datum").Value
         VEinstellungen.Veranstaltung = xmlNode.Attributes.GetNamedItem("Veranstaltung").Value
         VEinstellungen.Beobachter = xmlNode.Attributes.GetNamedItem("Beobachter").Value
@@ -2615,7 +2614,7 @@ Public Class speicher
     ''' Unpacks the chosen .krs into a plain .xkr copy in savepfad, loads it, and enables the menu
     ''' entries and the save button that need a loaded observation.
     ''' </summary>
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Friend Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
 
         If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
