@@ -66,6 +66,7 @@ Partial Class Copyright
         Me.TB_Nutzung.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.TB_Nutzung.Size = New System.Drawing.Size(456, 150)
         Me.TB_Nutzung.TabIndex = 3
+        Me.TB_Nutzung.TabStop = False
         '
         'B_OK
         '
