@@ -336,4 +336,79 @@ Partial Public Class OOexport
         ' The export dialog starts from the default set in the options.
         CheckBox1.Checked = optionen.ChB_ODS_Standard.Checked
     End Sub
+
+    Public Sub exportieren()
+        ' Unpacks the template into datei, writes the observation into its content.xml and packs
+        ' datei again into Beobachtung\archive.ods.
+        Dim inhalt As String = Application.StartupPath & "\datei\content.xml"
+        Dim xdoc As New XmlDocument
+        ProgressBar1.Value = 0
+        entzipfile()
+        ProgressBar1.Value = 50
+        xdoc.Load(inhalt)
+        ausfuellen(xdoc)
+        ProgressBar1.Value = 100
+        xdoc.Save(inhalt)
+        ProgressBar1.Value = 150
+        zipfile()
+        ProgressBar1.Value = 200
+        ' "Kampf ansehen" in Beobachtung calls this without showing the dialog and always opens the
+        ' sheet; from the dialog CheckBox1 decides.
+        If CheckBox1.Checked Or Not Visible Then convert()
+    End Sub
+
+    Public Sub ausfuellen(ByVal xdoc As XmlDocument)
+        ' Every template cell holds one placeholder "#NAME#". The pairs are queued with xreplace and
+        ' written in one pass by xreplaces; the sheet shows fights 1 to Kampf(0), the current one
+        ' included. The values go in as XML, so their text is escaped.
+        Dim xname As New XmlNamespaceManager(xdoc.NameTable)
+        xname.AddNamespace("table", "urn:oasis:names:tc:opendocument:xmlns:table:1.0")
+        xname.AddNamespace("text", "urn:oasis:names:tc:opendocument:xmlns:text:1.0")
+        Dim root As XmlNode = xdoc.SelectSingleNode("//table:table", xname)
+        Dim zfarben As New Dictionary(Of String, String)
+        ' A second export from the same dialog must not find the pairs of the first one.
+        olds.Clear()
+        news.Clear()
+        id = 0
+
+        xreplace("#Veranstaltung#", Security.SecurityElement.Escape(VEinstellungen.Veranstaltung), root, xname)
+        xreplace("#DATUM#", VEinstellungen.DATUM.ToShortDateString, root, xname)
+        xreplace("#Beobachter#", Security.SecurityElement.Escape(VEinstellungen.Beobachter), root, xname)
+        xreplace("#KR_A#", Security.SecurityElement.Escape(VEinstellungen.A), root, xname)
+        xreplace("#KR_B#", Security.SecurityElement.Escape(VEinstellungen.B), root, xname)
+        xreplace("#KR_C#", Security.SecurityElement.Escape(VEinstellungen.C), root, xname)
+        xreplace("#KR_D#", Security.SecurityElement.Escape(VEinstellungen.D), root, xname)
+        xreplace("#KR_E#", Security.SecurityElement.Escape(VEinstellungen.EE), root, xname)
+
+        Beobachtung.maxSeite = Beobachtung.Kampf(0)
+        For i = 1 To Beobachtung.maxSeite
+            xreplace("#KAMPFZEIT_" & i & "#", Beobachtung.KAMPFZEIT(i), root, xname)
+            xreplace("#SWG_" & i & "#", Beobachtung.SWG(i), root, xname)
+            xreplace("#BEOB_HKR_" & i & "#", Beobachtung.BEOB_HKR(i), root, xname)
+            xreplace("#BEOB_ARL_" & i & "#", Beobachtung.BEOB_ARL(i), root, xname)
+            xreplace("#BEOB_ARR_" & i & "#", Beobachtung.BEOB_ARR(i), root, xname)
+            ' Rows 1 to 3 of a fight are HKR, ARL and ARR, columns 1 to 10 the actions. The text
+            ' colour FB becomes the text style "FB_<colour>", the cell colour ZFB the cell style
+            ' "ZFB_<colour>"; the template defines those for red, Khaki and LightCoral.
+            For j = 1 To 3
+                For x = 1 To 10
+                    Dim platz As String = "#BEOB_" & i & "_" & j & "_" & x & "#"
+                    Dim wert As String = Security.SecurityElement.Escape(Beobachtung.BEOB(i, j, x))
+                    If wert <> "" And Beobachtung.FB(i, j, x) <> "" Then
+                        wert = "<text:span text:style-name=""FB_" & Beobachtung.FB(i, j, x) & """>" & wert & "</text:span>"
+                    End If
+                    xreplace(platz, wert, root, xname)
+                    If Beobachtung.ZFB(i, j, x) <> "" Then zfarben(platz) = Beobachtung.ZFB(i, j, x)
+                Next
+            Next
+        Next
+
+        ' The cell styles are set while the cells still hold their placeholders.
+        For Each el As XmlElement In root.SelectNodes("table:table-row/table:table-cell", xname)
+            If zfarben.ContainsKey(el.InnerText) Then
+                el.SetAttribute("style-name", xname.LookupNamespace("table"), "ZFB_" & zfarben(el.InnerText))
+            End If
+        Next
+        xreplaces(olds, news, root, xname)
+    End Sub
 End Class

@@ -1,8 +1,4 @@
 ' TEMPORARY placeholders so the build compiles while the real parts are written. Must be gone before the final commit.
-Partial Public Class OOexport
-    Public Sub exportieren()
-    End Sub
-End Class
 Partial Public Class Beobachtung
     Private Sub typbestimmung()
     End Sub
