@@ -403,10 +403,14 @@ Partial Public Class OOexport
             Next
         Next
 
-        ' The cell styles are set while the cells still hold their placeholders.
+        ' The cell styles are set while the cells still hold their placeholders; placeholders of
+        ' fights not observed (the template holds more) are left blank.
         For Each el As XmlElement In root.SelectNodes("table:table-row/table:table-cell", xname)
             If zfarben.ContainsKey(el.InnerText) Then
                 el.SetAttribute("style-name", xname.LookupNamespace("table"), "ZFB_" & zfarben(el.InnerText))
+            End If
+            If el.InnerText.StartsWith("#") And el.InnerText.EndsWith("#") And Not olds.Contains(el.InnerText) Then
+                xreplace(el.InnerText, "", root, xname)
             End If
         Next
         xreplaces(olds, news, root, xname)
