@@ -342,7 +342,11 @@ Partial Public Class OOexport
         ' datei again into Beobachtung\archive.ods.
         Dim inhalt As String = Application.StartupPath & "\datei\content.xml"
         Dim xdoc As New XmlDocument
+        ' Kept as it is, so no line breaks get into the cells when it is saved again.
+        xdoc.PreserveWhitespace = True
         ProgressBar1.Value = 0
+        ' datei is shipped empty (everything in it is packed into the sheet), so it may be missing.
+        IO.Directory.CreateDirectory(Application.StartupPath & "\datei")
         entzipfile()
         ProgressBar1.Value = 50
         xdoc.Load(inhalt)
