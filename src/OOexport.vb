@@ -170,14 +170,14 @@ Partial Public Class OOexport
             Dim benutzer As String = "upload.example"
             Dim passwort As String = "<FTP_PASSWORD>"
             ' Remote name pattern, e.g. Veran 3, Matte 2 and Beobachter "X" give
-            ' "BEOB_<year>_3_M2_Beob_X.ods"; UploadFile shows progress, times out after 500 ms,
-            ' and cancelling is ignored.
+            ' "BEOB_<year>_3_M2_Beob_X.ods"; UploadFile times out after 500 ms. It shows no progress
+            ' dialog: Mono's dialog for it fails in its constructor, so the upload would never start.
             My.Computer.Network.UploadFile(System.IO.Path.GetFullPath(Form1.zielpfad & "\archive.ods"), _
                                            strDestURL & "BEOB_" & VEinstellungen.DATUM.Year.ToString() & "_" & _
                                             VEinstellungen.Veran.ToString() & "_" & "M" & VEinstellungen.Matte & "_" & "Beob_" & VEinstellungen.Beobachter & ".ods", _
                                            benutzer, _
                                            passwort, _
-                                           True, _
+                                           False, _
                                            500, _
                                            FileIO.UICancelOption.DoNothing)
 
