@@ -1,4 +1,13 @@
 Public Class ExportTests
+    Implements IDisposable
+
+    ' filldata writes into the shared Beobachtung and VEinstellungen forms (colour names like "weiss"
+    ' that a text box refuses); they are made anew for the tests that follow.
+    Public Sub Dispose() Implements IDisposable.Dispose
+        MyProject.Forms.Beobachtung = Nothing
+        MyProject.Forms.VEinstellungen = Nothing
+    End Sub
+
     ' Fills a template's content.xml (unpacked with 7z from the file beside the tests) the way
     ' exportieren does and gives the cells of each row of the sheet.
     Private Shared Function Bogen(vorlage As String) As Xml.XmlNode()()
