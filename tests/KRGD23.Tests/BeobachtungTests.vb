@@ -1,4 +1,3 @@
-Imports System.Reflection
 
 Public Class BeobachtungTests
     ' The Turnier window as the user confirms it: three referees A-C (slots 1-3 main, 9-11 assistant).

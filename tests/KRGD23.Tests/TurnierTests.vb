@@ -1,5 +1,3 @@
-Imports System.Net.Sockets
-Imports System.Reflection
 
 ' Turnier (VEinstellungen), createlists und das Internet-Update der Kampfrichterliste.
 Public Class TurnierTests
