@@ -170,14 +170,14 @@ Partial Public Class OOexport
             Dim benutzer As String = "upload.example"
             Dim passwort As String = "<FTP_PASSWORD>"
             ' Remote name pattern, e.g. Veran 3, Matte 2 and Beobachter "X" give
-            ' "BEOB_<year>_3_M2_Beob_X.ods"; UploadFile shows progress, times out after 500 ms,
-            ' and cancelling is ignored.
+            ' "BEOB_<year>_3_M2_Beob_X.ods"; UploadFile times out after 500 ms. It shows no progress
+            ' dialog: Mono's dialog for it fails in its constructor, so the upload would never start.
             My.Computer.Network.UploadFile(System.IO.Path.GetFullPath(Form1.zielpfad & "\archive.ods"), _
                                            strDestURL & "BEOB_" & VEinstellungen.DATUM.Year.ToString() & "_" & _
                                             VEinstellungen.Veran.ToString() & "_" & "M" & VEinstellungen.Matte & "_" & "Beob_" & VEinstellungen.Beobachter & ".ods", _
                                            benutzer, _
                                            passwort, _
-                                           True, _
+                                           False, _
                                            500, _
                                            FileIO.UICancelOption.DoNothing)
 
@@ -335,5 +335,88 @@ Partial Public Class OOexport
     Private Sub OOexport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The export dialog starts from the default set in the options.
         CheckBox1.Checked = optionen.ChB_ODS_Standard.Checked
+    End Sub
+
+    Public Sub exportieren()
+        ' Unpacks the template into datei, writes the observation into its content.xml and packs
+        ' datei again into Beobachtung\archive.ods.
+        Dim inhalt As String = Application.StartupPath & "\datei\content.xml"
+        Dim xdoc As New XmlDocument
+        ' Kept as it is, so no line breaks get into the cells when it is saved again.
+        xdoc.PreserveWhitespace = True
+        ProgressBar1.Value = 0
+        ' datei is shipped empty (everything in it is packed into the sheet), so it may be missing.
+        IO.Directory.CreateDirectory(Application.StartupPath & "\datei")
+        entzipfile()
+        ProgressBar1.Value = 50
+        xdoc.Load(inhalt)
+        ausfuellen(xdoc)
+        ProgressBar1.Value = 100
+        xdoc.Save(inhalt)
+        ProgressBar1.Value = 150
+        zipfile()
+        ProgressBar1.Value = 200
+        ' "Kampf ansehen" in Beobachtung calls this without showing the dialog and always opens the
+        ' sheet; from the dialog CheckBox1 decides.
+        If CheckBox1.Checked Or Not Visible Then convert()
+    End Sub
+
+    Public Sub ausfuellen(ByVal xdoc As XmlDocument)
+        ' Every template cell holds one placeholder "#NAME#". The pairs are queued with xreplace and
+        ' written in one pass by xreplaces; the sheet shows fights 1 to Kampf(0), the current one
+        ' included. The values go in as XML, so their text is escaped.
+        Dim xname As New XmlNamespaceManager(xdoc.NameTable)
+        xname.AddNamespace("table", "urn:oasis:names:tc:opendocument:xmlns:table:1.0")
+        xname.AddNamespace("text", "urn:oasis:names:tc:opendocument:xmlns:text:1.0")
+        Dim root As XmlNode = xdoc.SelectSingleNode("//table:table", xname)
+        Dim zfarben As New Dictionary(Of String, String)
+        ' A second export from the same dialog must not find the pairs of the first one.
+        olds.Clear()
+        news.Clear()
+        id = 0
+
+        xreplace("#Veranstaltung#", Security.SecurityElement.Escape(VEinstellungen.Veranstaltung), root, xname)
+        xreplace("#DATUM#", VEinstellungen.DATUM.ToShortDateString, root, xname)
+        xreplace("#Beobachter#", Security.SecurityElement.Escape(VEinstellungen.Beobachter), root, xname)
+        xreplace("#KR_A#", Security.SecurityElement.Escape(VEinstellungen.A), root, xname)
+        xreplace("#KR_B#", Security.SecurityElement.Escape(VEinstellungen.B), root, xname)
+        xreplace("#KR_C#", Security.SecurityElement.Escape(VEinstellungen.C), root, xname)
+        xreplace("#KR_D#", Security.SecurityElement.Escape(VEinstellungen.D), root, xname)
+        xreplace("#KR_E#", Security.SecurityElement.Escape(VEinstellungen.EE), root, xname)
+
+        Beobachtung.maxSeite = Beobachtung.Kampf(0)
+        For i = 1 To Beobachtung.maxSeite
+            xreplace("#KAMPFZEIT_" & i & "#", Beobachtung.KAMPFZEIT(i), root, xname)
+            xreplace("#SWG_" & i & "#", Beobachtung.SWG(i), root, xname)
+            xreplace("#BEOB_HKR_" & i & "#", Beobachtung.BEOB_HKR(i), root, xname)
+            xreplace("#BEOB_ARL_" & i & "#", Beobachtung.BEOB_ARL(i), root, xname)
+            xreplace("#BEOB_ARR_" & i & "#", Beobachtung.BEOB_ARR(i), root, xname)
+            ' Rows 1 to 3 of a fight are HKR, ARL and ARR, columns 1 to 10 the actions. The text
+            ' colour FB becomes the text style "FB_<colour>", the cell colour ZFB the cell style
+            ' "ZFB_<colour>"; the template defines those for red, Khaki and LightCoral.
+            For j = 1 To 3
+                For x = 1 To 10
+                    Dim platz As String = "#BEOB_" & i & "_" & j & "_" & x & "#"
+                    Dim wert As String = Security.SecurityElement.Escape(Beobachtung.BEOB(i, j, x))
+                    If wert <> "" And Beobachtung.FB(i, j, x) <> "" Then
+                        wert = "<text:span text:style-name=""FB_" & Beobachtung.FB(i, j, x) & """>" & wert & "</text:span>"
+                    End If
+                    xreplace(platz, wert, root, xname)
+                    If Beobachtung.ZFB(i, j, x) <> "" Then zfarben(platz) = Beobachtung.ZFB(i, j, x)
+                Next
+            Next
+        Next
+
+        ' The cell styles are set while the cells still hold their placeholders; placeholders of
+        ' fights not observed (the template holds more) are left blank.
+        For Each el As XmlElement In root.SelectNodes("table:table-row/table:table-cell", xname)
+            If zfarben.ContainsKey(el.InnerText) Then
+                el.SetAttribute("style-name", xname.LookupNamespace("table"), "ZFB_" & zfarben(el.InnerText))
+            End If
+            If el.InnerText.StartsWith("#") And el.InnerText.EndsWith("#") And Not olds.Contains(el.InnerText) Then
+                xreplace(el.InnerText, "", root, xname)
+            End If
+        Next
+        xreplaces(olds, news, root, xname)
     End Sub
 End Class

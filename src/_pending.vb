@@ -1,5 +1,1 @@
 ' TEMPORARY placeholders so the build compiles while the real parts are written. Must be gone before the final commit.
-Partial Public Class OOexport
-    Public Sub exportieren()
-    End Sub
-End Class
