@@ -11,7 +11,7 @@ Public Class AuswertungTests
         Dim au = MyProject.Forms.Auswertung
         au.Show()
         au.B_Aktual.PerformClick()
-        ' Anna: main referee of fight 1 (0:30) with one heavy error (a Waza-ari where nothing was), assistant in fight 2 (1:00).
+        ' Anna: main referee of fight 1 (0:30) with one heavy error (an H where nothing was), assistant in fight 2 (1:00).
         Assert.Equal({"Anna", "1", "1", "10", "00:30", "1", "20"},
                      {au.TB_KR_A_Aus.Text, au.TB_HKR_A_FGes.Text, au.TB_HKR_A_SF.Text, au.TB_HKR_A_FP.Text, au.TB_HKR_A_Z.Text, au.TB_HKR_A_K.Text, au.TB_HKR_A_FP_Z.Text})
         Assert.Equal({"0", "01:00", "1", "10", "01:30", "2"},

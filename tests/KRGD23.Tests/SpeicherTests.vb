@@ -58,7 +58,7 @@ Public Class SpeicherTests
         b.Show()
         b.CB_Beob_HKR.Text = "Anna" : b.CB_Beob_AR_L.Text = "Bert" : b.CB_Beob_AR_R.Text = "Carl"
         b.B_Start_KR.PerformClick()
-        ' Fight 1: a right Waza-ari, then a Waza-ari Anna gives where nothing was (Kawa).
+        ' Fight 1: a right Waza-ari, then an H (Hansoku-make) Anna gives where nothing was (Kawa): a heavy error.
         For Each k In {b.B_Ww, b.B_OK_Beob, b.B_Hw, b.B_Kawa, b.B_FALSCH_Beob, b.B_N, b.B_OK_Beob}
             k.PerformClick()
         Next
