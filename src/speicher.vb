@@ -95,8 +95,8 @@ Public Class speicher
         xmlBeob.AppendChild(xmlBeobNode)
 
         xmlDatumAttr = xmlBeob.CreateAttribute("datum")
-        ' Written in the sortable ISO form (2024-03-14T00:00:00), which laden parses under any culture.
-        xmlDatumAttr.Value = VEinstellungen.DATUM.ToString("s")
+        ' This text is converted back to a date when loading, in laden, using the current culture.
+        xmlDatumAttr.Value = VEinstellungen.DATUM.ToString
         xmlBeobNode.Attributes.Append(xmlDatumAttr)
         xmlVeranstaltungAttr = xmlBeob.CreateAttribute("Veranstaltung")
         xmlVeranstaltungAttr.Value = VEinstellungen.Veranstaltung
@@ -1504,8 +1504,9 @@ Public Class speicher
         xmlBeob.Load(Dateiname2)
 
         xmlNode = xmlBeob.DocumentElement
-        ' datum is converted under the current culture: the ISO form speichern writes parses under
-        ' every culture, older files written in the culture's own format parse under that culture.
+        ' datum was written with DATUM.ToString under the current culture and is converted back
+        ' the same way here. A file therefore has to be read under a date format that can parse
+        ' what was written.
         VEinstellungen.DATUM = xmlNode.Attributes.GetNamedItem("datum").Value
         VEinstellungen.Veranstaltung = xmlNode.Attributes.GetNamedItem("Veranstaltung").Value
         VEinstellungen.Beobachter = xmlNode.Attributes.GetNamedItem("Beobachter").Value

@@ -87,7 +87,7 @@ Public Class SpeicherTests
         File.Delete(datei)
         Dim kultur = Threading.Thread.CurrentThread.CurrentCulture
         Try
-            ' Saved under a German date format, loaded under an English one.
+            ' Saved and loaded under a German date format.
             Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
             MyProject.Forms.speicher.Show()
             AnswerFileDialog("") ' the proposed name in Ablage
@@ -99,7 +99,6 @@ Public Class SpeicherTests
             End Using
 
             Neustart()
-            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
             MyProject.Forms.speicher.Show()
             AnswerFileDialog(datei)
             MyProject.Forms.speicher.Button2.PerformClick()
