@@ -3,10 +3,11 @@
 set -e
 cd "$(dirname "$0")/.."
 dotnet build tests/KRGD23.Tests/KRGD23.Tests.vbproj -nologo -v q
-RUNNER=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe)
 export MONO_IOMAP=all XML=/tmp/krgd-tests-$$.xml
 cd tests/KRGD23.Tests/bin/Debug/net48
-CMD="mono $RUNNER KRGD23.Tests.dll -noshadow -parallel none -xml $XML"
+# The runner sits beside the program, so Application.StartupPath is the program's folder as in a real start.
+cp ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.* .
+CMD="mono xunit.console.exe KRGD23.Tests.dll -noshadow -parallel none -xml $XML"
 set +e
 if [ -z "$DISPLAY" ]; then xvfb-run -a -s "-screen 0 1280x1024x24" $CMD; else $CMD; fi
 RC=$?

@@ -8,24 +8,30 @@ Public Class ExportTests
         MyProject.Forms.VEinstellungen = Nothing
     End Sub
 
-    ' Fills a template's content.xml (unpacked with 7z from the file beside the tests) the way
-    ' exportieren does and gives the cells of each row of the sheet.
-    Private Shared Function Bogen(vorlage As String) As Xml.XmlNode()()
-        Dim p = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("7z", "x -so " & vorlage & " content.xml") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-        Dim xdoc As New Xml.XmlDocument
+    ' Exports through the dialog's own button (7-Zip stand-in beside the program, sheet not opened,
+    ' no upload) and gives the cells of each row of Beobachtung\archive.ods.
+    Private Shared Function Bogen() As Xml.XmlNode()()
+        MyProject.Forms.Form1.zielpfad = "Beobachtung"
+        File.Delete("Beobachtung/archive.ods")
+        Dim o = MyProject.Forms.OOexport
+        o.Show()
+        o.CheckBox1.Checked = False
+        o.ChB_Upload.Checked = False
+        o.Button1.PerformClick()
+        Dim p = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("7z", "x -so Beobachtung/archive.ods content.xml") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim xdoc As New Xml.XmlDocument With {.PreserveWhitespace = True}
         xdoc.Load(p.StandardOutput)
-        MyProject.Forms.OOexport.ausfuellen(xdoc)
         Return xdoc.GetElementsByTagName("table:table-row").Cast(Of Xml.XmlNode).Select(Function(r) r.ChildNodes.Cast(Of Xml.XmlNode).ToArray).ToArray
     End Function
 
     <Theory>
-    <InlineData(4, "BeobachtungSRC.ods")>
-    <InlineData(5, "BeobachtungSRC5-2017.ods")>
-    Public Sub SheetCarriesEventRefereesAndCalls(kr As Integer, vorlage As String)
+    <InlineData(4)>
+    <InlineData(5)>
+    Public Sub SheetCarriesEventRefereesAndCalls(kr As Integer)
         MyProject.Forms.OOexport.filldata()
         MyProject.Forms.VEinstellungen.maxKR = kr
         MyProject.Forms.VEinstellungen.EE = "KR_E"
-        Dim z = Bogen(vorlage)
+        Dim z = Bogen()
         Assert.Equal("Ringelpitz mit anfassen hier", z(1)(1).InnerText)
         Assert.Equal("de Cheffe selbst", z(3)(1).InnerText)
         Assert.Equal(If(kr = 5, "KR_E", "KR_D"), z(3 + kr)(1).InnerText)
@@ -45,9 +51,9 @@ Public Class ExportTests
         MyProject.Forms.OOexport.filldata()
         v.Veranstaltung = "Judo & Co <Süd>"
         v.Beobachter = ""
-        Bogen("BeobachtungSRC.ods")
+        Bogen()
         v.A = "Neu"
-        Dim z = Bogen("BeobachtungSRC.ods")
+        Dim z = Bogen()
         Assert.Equal("Judo & Co <Süd>", z(1)(1).InnerText)
         Assert.Equal(" ", z(3)(1).InnerText)
         Assert.Equal("Neu", z(4)(1).InnerText)
