@@ -21,18 +21,6 @@ Public Class SpeicherTests
         t.Start()
     End Sub
 
-    ' Closes the next message box (the "file created" note after saving).
-    Friend Shared Sub Quittieren()
-        Dim t As New Timer With {.Interval = 200}
-        AddHandler t.Tick, Sub()
-                               Dim box = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.GetType().Name = "MessageBoxForm")
-                               If box Is Nothing Then Return
-                               t.Stop()
-                               box.Close()
-                           End Sub
-        t.Start()
-    End Sub
-
     Private Shared Function Alle(c As Control) As List(Of Control)
         Dim l As New List(Of Control)
         For Each k As Control In c.Controls
@@ -46,7 +34,6 @@ Public Class SpeicherTests
     Friend Shared Function ZweiKaempfe() As Beobachtung
         Dim f1 = MyProject.Forms.Form1
         f1.Show()
-        f1.savepfad = Environment.CurrentDirectory & "\Ablage\" ' under xunit, StartupPath is the runner's folder
         Neustart()
         Dim v = MyProject.Forms.VEinstellungen
         v.DATUM = New Date(2024, 3, 14) : v.Veran_M = "Landesmeisterschaft" : v.Veran_N = "Pfalz" : v.Veran_A = "U18" : v.Veran_O = "Speyer"
@@ -91,8 +78,7 @@ Public Class SpeicherTests
             Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
             MyProject.Forms.speicher.Show()
             AnswerFileDialog("") ' the proposed name in Ablage
-            Quittieren()
-            MyProject.Forms.speicher.Button1.PerformClick()
+            TurnierTests.Meldung(Sub() MyProject.Forms.speicher.Button1.PerformClick()) ' the "file created" note
             Using z As New GZipStream(File.OpenRead(datei), CompressionMode.Decompress)
                 Dim x = XDocument.Load(z).Root
                 Assert.Equal({"Beobachtung", "Otto"}, {x.Name.LocalName, x.@Beobachter})

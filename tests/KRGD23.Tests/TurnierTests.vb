@@ -10,7 +10,7 @@ Public Class TurnierTests
     End Function
 
     ' Führt aktion aus, schließt die MessageBox, die dabei erscheint, und gibt ihren Text zurück.
-    Private Shared Function Meldung(aktion As Action) As String
+    Friend Shared Function Meldung(aktion As Action) As String
         Dim text As String = Nothing
         Dim t As New Timer With {.Interval = 100}
         AddHandler t.Tick, Sub()
