@@ -45,15 +45,14 @@ Partial Public Class Bemerkungen
         ' Hauptkampfrichter
         i = 1
 
-        ' The main-referee scan starts at the index held in Kampf(Soft_KR). If that is 0 or less,
-        ' the loop body never runs and no box in this grid is written.
-        j = Beobachtung.Kampf(Soft_KR)
+        ' The main-referee scan starts at the current fight, Kampf(0), as the assistant scan below.
+        j = Beobachtung.Kampf(0)
         Do Until j < 1
             ' Only fights whose BEOB_HKR entry equals this referee's letter take a row. i advances
             ' only on a match, so fights that do not match leave no gap between rows.
             If Beobachtung.BEOB_HKR(j) = Soft_KR_Name Then
                 ' Match i goes to row 9 - i: the first, most recent match fills the _8_ boxes and
-                ' the eighth fills the _1_ boxes. Example: for referee C with Kampf(3) = 12 and C
+                ' the eighth fills the _1_ boxes. Example: for referee C with Kampf(0) = 12 and C
                 ' as main referee in fights 12, 9 and 4, fight 12 lands in row 8, fight 9 in row 7
                 ' and fight 4 in row 6. From the ninth match on no Case applies, so only the eight
                 ' most recent fights are shown, though the scan still runs down to fight 1.
@@ -161,8 +160,7 @@ Partial Public Class Bemerkungen
         ' Hilfskampfrichter
         i = 1
         ' i was reset to 1 above, so row numbering restarts for this grid. This scan starts at
-        ' Kampf(0), not Kampf(Soft_KR), so it can cover a different range of fights than the
-        ' main-referee scan. A value of 0 or less skips the loop entirely.
+        ' Kampf(0) too. A value of 0 or less skips the loop entirely.
         j = Beobachtung.Kampf(0)
         Do Until j < 1
             ' A fight counts when the letter appears on either side, in BEOB_ARL or in BEOB_ARR.

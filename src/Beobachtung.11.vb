@@ -78,6 +78,12 @@ Partial Public Class Beobachtung
                 Case 16
                     BEOB_ARR(Kampf(0)) = "H"
             End Select
+            ' Each referee's calls of this fight under the letter number 1 to 8, whichever the seat (Bemerkungen "Kämpfe").
+            For i = 1 To 10
+                b(HKR, Kampf(0), i) = BEOB(Kampf(0), 1, i)
+                b(ARL - 8, Kampf(0), i) = BEOB(Kampf(0), 2, i)
+                b(ARR - 8, Kampf(0), i) = BEOB(Kampf(0), 3, i)
+            Next
 
             ' The comparison is numeric, so seconds get two digits: "7" becomes "07", while "45"
             ' stays.

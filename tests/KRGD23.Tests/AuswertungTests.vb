@@ -47,4 +47,35 @@ Public Class AuswertungTests
         Assert.True(bem.ChB_Soft_KL_1g.Checked And bem.ChB_Soft_H_2r.Checked)
         Assert.Equal("ruhig und klar", bem.TB_Soft_Text.Text)
     End Sub
+
+    <Fact>
+    Public Sub KaempfeZeigenDieAufrufeJeSitzAuchNachDemLaden()
+        Dim b = SpeicherTests.ZweiKaempfe()
+        ' Fight 3 (Carl, Bert, Anna as in fight 2): all three give a right Waza-ari.
+        b.RB_Beob_alle_KR.Checked = True
+        b.B_Ww.PerformClick() : b.B_OK_Beob.PerformClick()
+        b.TB_SEK.Text = "45" : b.B_nächstK.PerformClick()
+        Dim f1 = MyProject.Forms.Form1
+        Dim autosave = Path.GetFullPath(f1.savepfad & "autosave_2024_Landesmeisterschaft_Pfalz_U18_M2_Beob_Otto-" & f1.offen & ".krs")
+        For Each geladen In {False, True}
+            If geladen Then
+                SpeicherTests.Neustart()
+                MyProject.Forms.speicher.Show()
+                SpeicherTests.AnswerFileDialog(autosave)
+                MyProject.Forms.speicher.Button2.PerformClick()
+            End If
+            MyProject.Forms.Auswertung.Show()
+            MyProject.Forms.Auswertung.B_Bemerk_KR.PerformClick()
+            Dim bem = MyProject.Forms.Bemerkungen
+            ' Anna: main referee of fight 1 (newest main-referee row), right assistant of fight 3 (row below the current fight 4).
+            bem.CB_Soft_KR.SelectedItem = "Anna"
+            bem.B_Kämpfe.PerformClick()
+            Assert.Equal({"Ww", "Hw (Kawa)=N", "", "", "Ww"},
+                         {bem.TB_Kämpfe_HKR_8_1.Text, bem.TB_Kämpfe_HKR_8_2.Text, bem.TB_Kämpfe_HKR_7_1.Text, bem.TB_Kämpfe_AR_15_1.Text, bem.TB_Kämpfe_AR_14_1.Text})
+            ' Carl: main referee of fights 3 and 2.
+            bem.CB_Soft_KR.SelectedItem = "Carl"
+            bem.B_Kämpfe.PerformClick()
+            Assert.Equal({"Ww", "Ww"}, {bem.TB_Kämpfe_HKR_7_1.Text, bem.TB_Kämpfe_HKR_6_1.Text})
+        Next
+    End Sub
 End Class
