@@ -828,7 +828,7 @@ Partial Public Class Auswertung
             If Beobachtung.ZQ(23) <= 0.5 Then TB_Ges_G_FP_Z.BackColor = Color.PaleGreen
             If Beobachtung.ZQ(23) <= 0.25 Then TB_Ges_G_FP_Z.BackColor = Color.Lime
             If Beobachtung.ZQ(23) > 1.5 Then TB_Ges_G_FP_Z.BackColor = Color.Red
-        ElseIf Microsoft.VisualBasic.Left(VEinstellungen.Veran_N, 3) = "RL-" Or VEinstellungen.Veran_N = "HE-" Then
+        ElseIf Microsoft.VisualBasic.Left(VEinstellungen.Veran_N, 3) = "RL-" Or Microsoft.VisualBasic.Left(VEinstellungen.Veran_N, 3) = "HE-" Then
             If Beobachtung.ZQ(1) <= 2 Then TB_HKR_A_FP_Z.BackColor = Color.Orange
             If Beobachtung.ZQ(1) <= 1 Then TB_HKR_A_FP_Z.BackColor = Color.Yellow
             If Beobachtung.ZQ(1) <= 0.5 Then TB_HKR_A_FP_Z.BackColor = Color.PaleGreen
