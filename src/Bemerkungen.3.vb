@@ -186,11 +186,13 @@ Partial Public Class Bemerkungen
         'Abhängigkeit zwischen Gewinner Verlierer 
 
         If Auswertung.Soft_KL_1(Soft_KR) = "+" Then
+            ChB_Soft_KL_1r.Checked = False
             ChB_Soft_KL_1g.Checked = True
         End If
         ' The three tests compare one value against three distinct strings, so at most one branch
         ' acts per criterion, even though the lookup is read up to three times.
         If Auswertung.Soft_KL_1(Soft_KR) = "-" Then
+            ChB_Soft_KL_1g.Checked = False
             ChB_Soft_KL_1r.Checked = True
         End If
         ' Empty is the only value that clears. Both boxes are reset so that nothing stays ticked
@@ -201,9 +203,11 @@ Partial Public Class Bemerkungen
         End If
 
         If Auswertung.Soft_KL_2(Soft_KR) = "+" Then
+            ChB_Soft_KL_2r.Checked = False
             ChB_Soft_KL_2g.Checked = True
         End If
         If Auswertung.Soft_KL_2(Soft_KR) = "-" Then
+            ChB_Soft_KL_2g.Checked = False
             ChB_Soft_KL_2r.Checked = True
         End If
         If Auswertung.Soft_KL_2(Soft_KR) = "" Then
@@ -211,12 +215,14 @@ Partial Public Class Bemerkungen
             ChB_Soft_KL_2r.Checked = False
         End If
 
-        ' For example, if Soft_KL_3 returns "-", ChB_Soft_KL_3r is ticked and ChB_Soft_KL_3g is
-        ' left unchanged.
+        ' For example, if Soft_KL_3 returns "-", ChB_Soft_KL_3g is cleared and ChB_Soft_KL_3r is
+        ' ticked.
         If Auswertung.Soft_KL_3(Soft_KR) = "+" Then
+            ChB_Soft_KL_3r.Checked = False
             ChB_Soft_KL_3g.Checked = True
         End If
         If Auswertung.Soft_KL_3(Soft_KR) = "-" Then
+            ChB_Soft_KL_3g.Checked = False
             ChB_Soft_KL_3r.Checked = True
         End If
         If Auswertung.Soft_KL_3(Soft_KR) = "" Then
@@ -225,9 +231,11 @@ Partial Public Class Bemerkungen
         End If
 
         If Auswertung.Soft_KL_4(Soft_KR) = "+" Then
+            ChB_Soft_KL_4r.Checked = False
             ChB_Soft_KL_4g.Checked = True
         End If
         If Auswertung.Soft_KL_4(Soft_KR) = "-" Then
+            ChB_Soft_KL_4g.Checked = False
             ChB_Soft_KL_4r.Checked = True
         End If
         If Auswertung.Soft_KL_4(Soft_KR) = "" Then
@@ -237,9 +245,11 @@ Partial Public Class Bemerkungen
 
 
         If Auswertung.Soft_KL_5(Soft_KR) = "+" Then
+            ChB_Soft_KL_5r.Checked = False
             ChB_Soft_KL_5g.Checked = True
         End If
         If Auswertung.Soft_KL_5(Soft_KR) = "-" Then
+            ChB_Soft_KL_5g.Checked = False
             ChB_Soft_KL_5r.Checked = True
         End If
         If Auswertung.Soft_KL_5(Soft_KR) = "" Then
@@ -248,9 +258,11 @@ Partial Public Class Bemerkungen
         End If
 
         If Auswertung.Soft_KL_6(Soft_KR) = "+" Then
+            ChB_Soft_KL_6r.Checked = False
             ChB_Soft_KL_6g.Checked = True
         End If
         If Auswertung.Soft_KL_6(Soft_KR) = "-" Then
+            ChB_Soft_KL_6g.Checked = False
             ChB_Soft_KL_6r.Checked = True
         End If
         If Auswertung.Soft_KL_6(Soft_KR) = "" Then
@@ -261,9 +273,11 @@ Partial Public Class Bemerkungen
         ' The KL_7 to KL_9, TF, A and H boxes have the veto handlers above. From here on, each
         ' Checked assignment also runs one of those handlers before the next line executes.
         If Auswertung.Soft_KL_7(Soft_KR) = "+" Then
+            ChB_Soft_KL_7r.Checked = False
             ChB_Soft_KL_7g.Checked = True
         End If
         If Auswertung.Soft_KL_7(Soft_KR) = "-" Then
+            ChB_Soft_KL_7g.Checked = False
             ChB_Soft_KL_7r.Checked = True
         End If
         If Auswertung.Soft_KL_7(Soft_KR) = "" Then
@@ -272,9 +286,11 @@ Partial Public Class Bemerkungen
         End If
 
         If Auswertung.Soft_KL_8(Soft_KR) = "+" Then
+            ChB_Soft_KL_8r.Checked = False
             ChB_Soft_KL_8g.Checked = True
         End If
         If Auswertung.Soft_KL_8(Soft_KR) = "-" Then
+            ChB_Soft_KL_8g.Checked = False
             ChB_Soft_KL_8r.Checked = True
         End If
         If Auswertung.Soft_KL_8(Soft_KR) = "" Then
@@ -283,9 +299,11 @@ Partial Public Class Bemerkungen
         End If
 
         If Auswertung.Soft_KL_9(Soft_KR) = "+" Then
+            ChB_Soft_KL_9r.Checked = False
             ChB_Soft_KL_9g.Checked = True
         End If
         If Auswertung.Soft_KL_9(Soft_KR) = "-" Then
+            ChB_Soft_KL_9g.Checked = False
             ChB_Soft_KL_9r.Checked = True
         End If
         If Auswertung.Soft_KL_9(Soft_KR) = "" Then
@@ -296,9 +314,11 @@ Partial Public Class Bemerkungen
         'tarifiye ise
         If Auswertung.Soft_TF_1(Soft_KR) = "+" Then
             ' The TF pairs use the same "+", "-" and empty mapping as the KL pairs.
+            ChB_Soft_TF_1r.Checked = False
             ChB_Soft_TF_1g.Checked = True
         End If
         If Auswertung.Soft_TF_1(Soft_KR) = "-" Then
+            ChB_Soft_TF_1g.Checked = False
             ChB_Soft_TF_1r.Checked = True
         End If
         If Auswertung.Soft_TF_1(Soft_KR) = "" Then
@@ -307,9 +327,11 @@ Partial Public Class Bemerkungen
         End If
 
         If Auswertung.Soft_TF_2(Soft_KR) = "+" Then
+            ChB_Soft_TF_2r.Checked = False
             ChB_Soft_TF_2g.Checked = True
         End If
         If Auswertung.Soft_TF_2(Soft_KR) = "-" Then
+            ChB_Soft_TF_2g.Checked = False
             ChB_Soft_TF_2r.Checked = True
         End If
         If Auswertung.Soft_TF_2(Soft_KR) = "" Then
@@ -318,9 +340,11 @@ Partial Public Class Bemerkungen
         End If
 
         If Auswertung.Soft_TF_3(Soft_KR) = "+" Then
+            ChB_Soft_TF_3r.Checked = False
             ChB_Soft_TF_3g.Checked = True
         End If
         If Auswertung.Soft_TF_3(Soft_KR) = "-" Then
+            ChB_Soft_TF_3g.Checked = False
             ChB_Soft_TF_3r.Checked = True
         End If
         If Auswertung.Soft_TF_3(Soft_KR) = "" Then
@@ -332,9 +356,11 @@ Partial Public Class Bemerkungen
 
         If Auswertung.Soft_A_1(Soft_KR) = "+" Then
             ' The A and H pairs use the same mapping as well.
+            ChB_Soft_A_1r.Checked = False
             ChB_Soft_A_1g.Checked = True
         End If
         If Auswertung.Soft_A_1(Soft_KR) = "-" Then
+            ChB_Soft_A_1g.Checked = False
             ChB_Soft_A_1r.Checked = True
         End If
         If Auswertung.Soft_A_1(Soft_KR) = "" Then
@@ -343,9 +369,11 @@ Partial Public Class Bemerkungen
         End If
 
         If Auswertung.Soft_A_2(Soft_KR) = "+" Then
+            ChB_Soft_A_2r.Checked = False
             ChB_Soft_A_2g.Checked = True
         End If
         If Auswertung.Soft_A_2(Soft_KR) = "-" Then
+            ChB_Soft_A_2g.Checked = False
             ChB_Soft_A_2r.Checked = True
         End If
         If Auswertung.Soft_A_2(Soft_KR) = "" Then
@@ -354,9 +382,11 @@ Partial Public Class Bemerkungen
         End If
 
         If Auswertung.Soft_H_1(Soft_KR) = "+" Then
+            ChB_Soft_H_1r.Checked = False
             ChB_Soft_H_1g.Checked = True
         End If
         If Auswertung.Soft_H_1(Soft_KR) = "-" Then
+            ChB_Soft_H_1g.Checked = False
             ChB_Soft_H_1r.Checked = True
         End If
         If Auswertung.Soft_H_1(Soft_KR) = "" Then
@@ -365,9 +395,11 @@ Partial Public Class Bemerkungen
         End If
 
         If Auswertung.Soft_H_2(Soft_KR) = "+" Then
+            ChB_Soft_H_2r.Checked = False
             ChB_Soft_H_2g.Checked = True
         End If
         If Auswertung.Soft_H_2(Soft_KR) = "-" Then
+            ChB_Soft_H_2g.Checked = False
             ChB_Soft_H_2r.Checked = True
         End If
         If Auswertung.Soft_H_2(Soft_KR) = "" Then
@@ -376,9 +408,11 @@ Partial Public Class Bemerkungen
         End If
 
         If Auswertung.Soft_H_3(Soft_KR) = "+" Then
+            ChB_Soft_H_3r.Checked = False
             ChB_Soft_H_3g.Checked = True
         End If
         If Auswertung.Soft_H_3(Soft_KR) = "-" Then
+            ChB_Soft_H_3g.Checked = False
             ChB_Soft_H_3r.Checked = True
         End If
         If Auswertung.Soft_H_3(Soft_KR) = "" Then
@@ -387,9 +421,11 @@ Partial Public Class Bemerkungen
         End If
 
         If Auswertung.Soft_H_4(Soft_KR) = "+" Then
+            ChB_Soft_H_4r.Checked = False
             ChB_Soft_H_4g.Checked = True
         End If
         If Auswertung.Soft_H_4(Soft_KR) = "-" Then
+            ChB_Soft_H_4g.Checked = False
             ChB_Soft_H_4r.Checked = True
         End If
         If Auswertung.Soft_H_4(Soft_KR) = "" Then
