@@ -90,9 +90,10 @@ Partial Public Class Beobachtung
             If TB_SEK.Text < 10 Then 'Zusatz0 für MIN UND SEK !!!!
                 TB_SEK.Text = "0" + TB_SEK.Text
             End If
-            ' The minute prefix is added without a check, so "3" becomes "03" and "12" becomes
-            ' "012".
-            TB_MIN.Text = "0" + TB_MIN.Text
+            ' Minutes below ten get a leading zero, so "3" becomes "03" while "12" stays.
+            If TB_MIN.Text < 10 Then
+                TB_MIN.Text = "0" + TB_MIN.Text
+            End If
             KAMPFZEIT(Kampf(0)) = TB_MIN.Text + ":" + TB_SEK.Text
             ' If none of the three category buttons is checked, no category is stored and no
             ' counter rises.
@@ -333,7 +334,7 @@ Partial Public Class Beobachtung
     End Sub
 
     Private Sub B_Start_KR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Start_KR.Click
-        If (CB_Beob_HKR.Text <> "" And CB_Beob_AR_L.Text <> "" And CB_Beob_AR_R.Text <> "") And (CB_Beob_HKR.Text <> CB_Beob_AR_R.Text) Or (CB_Beob_HKR.Text <> CB_Beob_AR_L.Text) Or (CB_Beob_AR_R.Text <> CB_Beob_AR_L.Text) Then
+        If (CB_Beob_HKR.Text <> "" And CB_Beob_AR_L.Text <> "" And CB_Beob_AR_R.Text <> "") And ((CB_Beob_HKR.Text <> CB_Beob_AR_R.Text) Or (CB_Beob_HKR.Text <> CB_Beob_AR_L.Text) Or (CB_Beob_AR_R.Text <> CB_Beob_AR_L.Text)) Then
 
             ' Starting swaps this button for the next-fight button and unlocks the input groups.
             B_nächstK.Visible = True
@@ -474,6 +475,7 @@ Partial Public Class Beobachtung
             c = 2
             RB_Beob_AR_L.Checked = True
         End If
+        Aktion = Aktion_alt
 
         ' An empty box leaves the stored observation untouched. A non-empty one is filtered by
         ' rem_fehler, and only a non-empty result clears that cell's colour entries.
