@@ -64,9 +64,9 @@ Partial Public Class Beobachtung
 
         'Kampfzeit (KAMPFZEIT) für den aktuellen Kampf (Kampfstand: Kampf(0)) eintragen
         If TB_SEK.Text < 10 Then TB_SEK.Text = "0" & TB_SEK.Text
-        ' The minute text always gets a leading "0". Example: 3 min 5 s gives "03" and "05", and
+        ' The minute text gets a leading "0" below 10. Example: 3 min 5 s gives "03" and "05", and
         ' KAMPFZEIT stores "03:05".
-        TB_MIN.Text = "0" & TB_MIN.Text
+        If TB_MIN.Text < 10 Then TB_MIN.Text = "0" & TB_MIN.Text
 
         KAMPFZEIT(Kampf(0)) = TB_MIN.Text & ":" & TB_SEK.Text
         ' If no radio button is checked, SWG keeps whatever value it already had for this bout.
@@ -252,7 +252,11 @@ Partial Public Class Beobachtung
     End Sub
 
     Private Sub B_Korr_KR_Paarung_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Korr_KR_Paarung.Click
+        If GB_Korr_KR.Visible Then Exit Sub
         GB_Korr_KR.Visible = True
+        CB_Korr_KR_HKR.Items.Clear()
+        CB_Korr_KR_AR_L.Items.Clear()
+        CB_Korr_KR_AR_R.Items.Clear()
         ' Empty name slots are skipped, so the lists only offer referees that are entered.
         If VEinstellungen.A <> "" Then
             CB_Korr_KR_HKR.Items.Add(VEinstellungen.A)
