@@ -60,8 +60,8 @@ Partial Public Class Beobachtung
             GB_Stopuhr.Visible = False
         End If
 
-        ' No Else branch here, so this only ever hides the Koka buttons. B_Tw_Click and B_Tr_Click
-        ' hide B_Hgr_K under the same setting.
+        ' The Koka buttons follow the setting. B_Tw_Click and B_Tr_Click hide B_Hgr_K under the
+        ' same setting.
         If VEinstellungen.ChB_Koka.Checked = True Then
             B_Kr.Enabled = False
             B_Kr.Visible = False
@@ -69,6 +69,13 @@ Partial Public Class Beobachtung
             B_Kw.Visible = False
             B_Hz_K.Enabled = False
             B_Hz_K.Visible = False
+        Else
+            B_Kr.Enabled = True
+            B_Kr.Visible = True
+            B_Kw.Enabled = True
+            B_Kw.Visible = True
+            B_Hz_K.Enabled = True
+            B_Hz_K.Visible = True
         End If
 
 
@@ -93,6 +100,13 @@ Partial Public Class Beobachtung
             ' layouts, and only its top moves.
             GB_Wertung.SetBounds(10, 57, 134, 143)
         Else
+            B_Yr.Enabled = True
+            B_Yr.Visible = True
+            B_Yw.Enabled = True
+            B_Yw.Visible = True
+            B_Hz_Y.Enabled = True
+            B_Hz_Y.Visible = True
+
             B_Ww.SetBounds(65, 19, 30, 30)
             B_Iw.SetBounds(95, 19, 30, 30)
             B_Wr.SetBounds(65, 51, 30, 30)
