@@ -1,4 +1,6 @@
 Public Class Korrektur
+    Private abgezogen As Boolean = False
+
     Private Sub Form9_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         GB_Korr_KR.Visible = False
         Me.Text = Form1.offen.ToString & "| Korrektur"
@@ -8,6 +10,9 @@ Public Class Korrektur
 
     Private Sub B_Korr_KR_Paarung_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Korr_KR_Paarung.Click
         GB_Korr_KR.Visible = True
+        CB_Korr_KR_HKR.Items.Clear()
+        CB_Korr_KR_AR_L.Items.Clear()
+        CB_Korr_KR_AR_R.Items.Clear()
 
 
         ' Empty slots are skipped, so all three lists hold the same names in the same order, A
@@ -54,9 +59,12 @@ Public Class Korrektur
         CB_Korr_KR_AR_L.Text = Beobachtung.CB_Beob_AR_L.Text
         CB_Korr_KR_AR_R.Text = Beobachtung.CB_Beob_AR_R.Text
         'aktuelle Position nullt um Addition zu vermeiden, dass als Kampf verrechnet wird
-        Beobachtung.Kampf(Beobachtung.HKR) -= 1
-        Beobachtung.Kampf(Beobachtung.ARR) -= 1
-        Beobachtung.Kampf(Beobachtung.ARL) -= 1
+        If Not abgezogen Then
+            Beobachtung.Kampf(Beobachtung.HKR) -= 1
+            Beobachtung.Kampf(Beobachtung.ARR) -= 1
+            Beobachtung.Kampf(Beobachtung.ARL) -= 1
+            abgezogen = True
+        End If
     End Sub
 
     Private Sub B_Korr_KR_OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Korr_KR_OK.Click
@@ -71,7 +79,17 @@ Public Class Korrektur
         Beobachtung.Kampf(Beobachtung.ARR) += 1
         Beobachtung.Kampf(Beobachtung.ARL) += 1
         GB_Korr_KR.Visible = False
+        abgezogen = False
         Me.Close()
+    End Sub
+
+    Private Sub Korrektur_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        If abgezogen Then
+            Beobachtung.Kampf(Beobachtung.HKR) += 1
+            Beobachtung.Kampf(Beobachtung.ARR) += 1
+            Beobachtung.Kampf(Beobachtung.ARL) += 1
+            abgezogen = False
+        End If
     End Sub
 
  
