@@ -107,14 +107,27 @@ Public Class VEinstellungen
         GB_B.Visible = True
         B_OK_Ein.Visible = True
         B_ÄND_Ein.Visible = True
-        ' Implicit conversion of the text; with no count selected the text is empty and the
-        ' conversion throws.
+        ' Implicit conversion of the text; with no count selected the text is empty and is
+        ' rejected first, since the conversion would throw.
+        If CB_AnzKR.Text = "" Then
+            MessageBox.Show(optionen.sprache("pflichtfeld"), optionen.sprache("fehler"), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)
+            Exit Sub
+        End If
         maxKR = CB_AnzKR.Text
         Matte = CB_MatteNr.Text
     End Sub
 
     Private Sub B_OK_Ein_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_OK_Ein.Click
         ' Einstellungen speichern und Labelübrschriften ändern
+        If CB_AnzKR.Text = "" Then
+            MessageBox.Show(optionen.sprache("pflichtfeld"), optionen.sprache("fehler"), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)
+            Exit Sub
+        End If
+        ' After ÄNDERN the event group is open again; its values are taken over here.
+        If GB_V.Enabled Then
+            B_OK_V_Click(sender, e)
+            If GB_V.Enabled Then Exit Sub
+        End If
         maxKR = CB_AnzKR.Text
         Matte = CB_MatteNr.Text
 
@@ -123,10 +136,10 @@ Public Class VEinstellungen
 
         GB_V.Enabled = False
         GB_KR.Enabled = False
-        ' These flags are only ever set to True here. Unchecking the box before a later confirm
-        ' does not reset them.
-        If ChB_Video.Checked = True Then Video = True
-        If ChB_Koka.Checked = True Then koka = True
+        ' These flags follow the boxes on every confirm, so unchecking a box before a later
+        ' confirm resets them.
+        Video = ChB_Video.Checked
+        koka = ChB_Koka.Checked
 
         A = CB_KR_A_Ein.Text
         B = CB_KR_B_Ein.Text
