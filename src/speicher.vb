@@ -20,7 +20,7 @@ Public Class speicher
 
     Dim di As DriveInfo
     Dim dir As New DirectoryInfo(".")
-    Dim dir2 As DirectoryInfo = Directory.CreateDirectory("c:\krgdtest")
+    Dim dir2 As New DirectoryInfo("c:\krgdtest")
     Dim dir3 As New DirectoryInfo("C:\Users\pridedor\Documents\Visual Studio 2005\Projects\KRGD_1\KRGD_1\bin\Debug\")
     Dim fil As New FileInfo("c:\windows\notepad.exe")
     Dim fil2 As FileInfo
@@ -1452,27 +1452,34 @@ Public Class speicher
         ' XML is saved relative to the current directory, and that same relative name is read
         ' back, compressed and deleted below.
         zufall = System.IO.Path.GetRandomFileName()
-        xmlBeob.Save(zufall)
-        datei = zufall
-        Dim Stream_In As New System.IO.FileStream(datei, System.IO.FileMode.Open)
-        ' VB array bounds give the upper index, so Length - 1 sizes the array to exactly Length
-        ' bytes: a 1200-byte file gives buf(0 To 1199). An empty file gives a zero-length array.
-        Dim buf(Stream_In.Length - 1) As Byte
-        Stream_In.Read(buf, 0, buf.Length)
-        Stream_In.Close()
+        Dim Stream_In As System.IO.FileStream = Nothing
+        Try
+            xmlBeob.Save(zufall)
+            datei = zufall
+            Stream_In = New System.IO.FileStream(datei, System.IO.FileMode.Open)
+            ' VB array bounds give the upper index, so Length - 1 sizes the array to exactly Length
+            ' bytes: a 1200-byte file gives buf(0 To 1199). An empty file gives a zero-length array.
+            Dim buf(Stream_In.Length - 1) As Byte
+            Stream_In.Read(buf, 0, buf.Length)
+            Stream_In.Close()
 
-        filename2 = filename
-        ' FileMode.Create truncates an existing file of the same name. The dialog's overwrite
-        ' prompt is the only guard before that.
-        stream = New FileStream(filename2, FileMode.Create)
-        zip = New System.IO.Compression.GZipStream(stream, System.IO.Compression.CompressionMode.Compress)
-        zip.Write(buf, 0, buf.Length)
-        zip.Flush()
-        ' Closing the GZipStream writes the gzip trailer and closes the FileStream under it. It
-        ' has to come before stream.Close, or the .krs file is left without the trailer.
-        zip.Close()
-        stream.Close()
-        File.Delete(zufall)
+            filename2 = filename
+            ' FileMode.Create truncates an existing file of the same name. The dialog's overwrite
+            ' prompt is the only guard before that.
+            stream = New FileStream(filename2, FileMode.Create)
+            zip = New System.IO.Compression.GZipStream(stream, System.IO.Compression.CompressionMode.Compress)
+            zip.Write(buf, 0, buf.Length)
+            zip.Flush()
+            ' Closing the GZipStream writes the gzip trailer and closes the FileStream under it. It
+            ' has to come before stream.Close, or the .krs file is left without the trailer.
+            zip.Close()
+            stream.Close()
+        Finally
+            If Stream_In IsNot Nothing Then Stream_In.Close()
+            File.Delete(zufall)
+            If zip IsNot Nothing Then zip.Close()
+            If stream IsNot Nothing Then stream.Close()
+        End Try
     End Sub
     ''' <summary>
     ''' Fills VEinstellungen, Beobachtung and Auswertung from the unpacked .xkr copy, then reopens
@@ -2627,15 +2634,21 @@ Public Class speicher
             ' erstellt einen StreamReader um die im GZIP-Stream enthaltene Datei einzulesen
             Dim zipstream As New System.IO.Compression.GZipStream(instream, System.IO.Compression.CompressionMode.Decompress)
             Dim sr As New StreamReader(zipstream)
-            ' The whole decompressed XML is read into memory and written to savepfad with the .xkr
-            ' extension, replacing any file of that name. laden then derives the same path from
-            ' Dateiname.
-            My.Computer.FileSystem.WriteAllText(Form1.savepfad & System.IO.Path.GetFileNameWithoutExtension(Dateiname) & ".xkr", sr.ReadToEnd, False)
-
-            sr.Close()
-            ' Closing the StreamReader also closes the GZipStream and the FileStream under it.
-            ' This releases the .krs file before laden runs.
-            instream.Close()
+            Try
+                ' The whole decompressed XML is read into memory and written to savepfad with the .xkr
+                ' extension, replacing any file of that name. laden then derives the same path from
+                ' Dateiname.
+                My.Computer.FileSystem.WriteAllText(Form1.savepfad & System.IO.Path.GetFileNameWithoutExtension(Dateiname) & ".xkr", sr.ReadToEnd, False)
+            ' Data that is not gzip throws InvalidDataException on .NET and IOException under Mono.
+            Catch ex As Exception When TypeOf ex Is InvalidDataException OrElse TypeOf ex Is IOException
+                MessageBox.Show(ex.Message, optionen.sprache("laden"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
+            Finally
+                sr.Close()
+                ' Closing the StreamReader also closes the GZipStream and the FileStream under it.
+                ' This releases the .krs file before laden runs.
+                instream.Close()
+            End Try
             laden(Dateiname)
 
             Form1.TSMenu4.Enabled = True
