@@ -40,11 +40,13 @@ Public Class AuswertungTests
         Assert.Equal({"+", "-", "+", "", "ruhig und klar"}, {au.Soft_KL_1(2), au.Soft_H_2(2), au.Soft_TF_3(2), au.Soft_A_1(2), au.Soft_Prosa(2)})
         Assert.Null(au.Soft_Prosa(1))
 
-        ' Choosing another referee and back shows what was stored.
+        ' Choosing another referee and back shows what was stored, also where their marks differ.
         bem.CB_Soft_KR.SelectedItem = "Anna"
         Assert.False(bem.ChB_Soft_KL_1g.Checked)
+        bem.ChB_Soft_KL_1r.Checked = True : bem.B_Soft_OK.PerformClick()
         bem.CB_Soft_KR.SelectedItem = "Bert"
         Assert.True(bem.ChB_Soft_KL_1g.Checked And bem.ChB_Soft_H_2r.Checked)
+        Assert.False(bem.ChB_Soft_KL_1r.Checked)
         Assert.Equal("ruhig und klar", bem.TB_Soft_Text.Text)
     End Sub
 

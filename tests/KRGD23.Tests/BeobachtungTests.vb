@@ -47,6 +47,10 @@ Public Class BeobachtungTests
         Assert.Equal("2. Kampf", b.TB_Kampf.Text)
         Assert.Equal({"A", "B", "C", "00:03"}, {b.BEOB_HKR(1), b.BEOB_ARL(1), b.BEOB_ARR(1), b.KAMPFZEIT(1)})
         Assert.True(File.Exists(ablage & "autosave_2024_DEM_Maenner_M1_Beob_Otto-" & MyProject.Forms.Form1.offen & ".krs"))
+        ' A fight of ten minutes or more keeps its two minute digits.
+        Klick(b.B_Ww, b.B_OK_Beob)
+        b.TB_MIN.Text = "12" : b.TB_SEK.Text = "5" : Klick(b.B_nächstK)
+        Assert.Equal("12:05", b.KAMPFZEIT(2))
         Directory.Delete(ablage, True)
         MyProject.Forms.Form1.savepfad = altePfad
     End Sub
@@ -88,6 +92,8 @@ Public Class BeobachtungTests
             Assert.Equal({0, 0, 0}, {b.YN(10), b.LF(10), b.W(10)})
             Assert.Equal({0, 0}, {b.HN(1), b.HN_Kawa(1)})
             Assert.Equal({"", "Ww"}, {b.TB_aktK_ARL_A1.Text, b.TB_aktK_ARR_A1.Text})
+            ' Clicking a box while another referee's button is checked stays on that box's action.
+            Assert.Equal("1. Aktion", b.TB_Aktion.Text)
         Finally
             b.Dispose()
             koka.Checked = False

@@ -113,6 +113,12 @@ Public Class SpeicherTests
         Assert.False(File.Exists(datei))
         AnswerFileDialog(Nothing)
         MyProject.Forms.speicher.Button2.PerformClick()
+        ' A file that is not a saved observation is refused with a message.
+        Dim fremd = Path.GetFullPath("Ablage/fremd.krs")
+        File.WriteAllText(fremd, "kein gzip")
+        AnswerFileDialog(fremd)
+        Assert.NotNull(TurnierTests.Meldung(Sub() MyProject.Forms.speicher.Button2.PerformClick()))
+        File.Delete(fremd)
         Assert.Same(b, MyProject.Forms.Beobachtung)
         Assert.False(b.IsDisposed)
         Assert.Equal("3. Kampf", b.TB_Kampf.Text)

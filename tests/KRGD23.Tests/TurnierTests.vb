@@ -58,6 +58,9 @@ Public Class TurnierTests
         v.CB_VKlasse.Text = "U18"
         Assert.Equal("Bitte alle Pflichtfelder ausfüllen.", Meldung(Sub() v.B_OK_V.PerformClick()))
         Assert.False(v.GB_KR.Visible)
+        ' Ohne Anzahl der Kampfrichter meldet das Gesamt-OK dasselbe.
+        v.CB_VArt.Text = "Landesmeisterschaft" : v.B_OK_V.PerformClick()
+        Assert.Equal("Bitte alle Pflichtfelder ausfüllen.", Meldung(Sub() v.B_OK_Ein.PerformClick()))
     End Sub
 
     <Fact>
@@ -84,6 +87,12 @@ Public Class TurnierTests
                  End Sub)
         v.Button1.PerformClick()
         Assert.Equal("Gisela Entwurf", v.CB_KR_A_Ein.Text)
+        ' Nach Ändern übernimmt das Gesamt-OK auch die geänderte Veranstaltung.
+        v.B_OK_Ein.PerformClick()
+        v.B_ÄND_Ein.PerformClick()
+        v.CB_VKlasse.Text = "U21"
+        v.B_OK_Ein.PerformClick()
+        Assert.Equal({"Landesmeisterschaft Pfalz U21 in ", "Gisela Entwurf"}, {v.Veranstaltung, v.A})
     End Sub
 
     ' "Ja" im Internet-Update: mit dem Ersatz-Server (stubs/judge-lists) und ohne ihn.
