@@ -1461,7 +1461,6 @@ Public Class speicher
             ' bytes: a 1200-byte file gives buf(0 To 1199). An empty file gives a zero-length array.
             Dim buf(Stream_In.Length - 1) As Byte
             Stream_In.Read(buf, 0, buf.Length)
-            Stream_In.Close()
 
             filename2 = filename
             ' FileMode.Create truncates an existing file of the same name. The dialog's overwrite
@@ -1470,13 +1469,12 @@ Public Class speicher
             zip = New System.IO.Compression.GZipStream(stream, System.IO.Compression.CompressionMode.Compress)
             zip.Write(buf, 0, buf.Length)
             zip.Flush()
-            ' Closing the GZipStream writes the gzip trailer and closes the FileStream under it. It
-            ' has to come before stream.Close, or the .krs file is left without the trailer.
-            zip.Close()
-            stream.Close()
         Finally
+            ' Also after a failed write, the temporary XML is released and deleted and the .krs closed.
             If Stream_In IsNot Nothing Then Stream_In.Close()
             File.Delete(zufall)
+            ' Closing the GZipStream writes the gzip trailer and closes the FileStream under it. It
+            ' has to come before stream.Close, or the .krs file is left without the trailer.
             If zip IsNot Nothing Then zip.Close()
             If stream IsNot Nothing Then stream.Close()
         End Try
