@@ -27,16 +27,16 @@ Partial Public Class Beobachtung
                 End If
             End If
 
-            ' This runs for every key while the group is visible, not only Y or Z, so any
-            ' keystroke re-stamps testtime1 or testtime2 with the current seconds since midnight.
+            ' This runs for every key while the group is visible, not only Y or Z; only Y or Z
+            ' stamps testtime1 or testtime2 with the current seconds since midnight.
             If Stoppuhr.Enabled = True Then
                 PB_Stopuhr.BackColor = Color.Green
                 zeit_läuft = True
-                testtime1 = DateAndTime.Timer
+                If e.KeyData = Keys.Y Or e.KeyData = Keys.Z Then testtime1 = DateAndTime.Timer
             Else
                 PB_Stopuhr.BackColor = Color.Red
                 zeit_läuft = False
-                testtime2 = DateAndTime.Timer
+                If e.KeyData = Keys.Y Or e.KeyData = Keys.Z Then testtime2 = DateAndTime.Timer
             End If
 
         End If

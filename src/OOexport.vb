@@ -167,8 +167,12 @@ Partial Public Class OOexport
 
             Dim strDestURL As String = ""
             strDestURL = "ftp://upload.example/kras/krgd/"
-            Dim benutzer As String = "upload.example"
-            Dim passwort As String = "<FTP_PASSWORD>"
+            ' Login and password are the ftpBenutzer and ftpPasswort options of settings.xml.
+            Dim Xmlfile As New XmlDocument
+            Xmlfile.Load("settings.xml")
+            Dim Sub1 As XmlNode = Xmlfile.SelectSingleNode("settings")
+            Dim benutzer As String = Sub1.Attributes.GetNamedItem("ftpBenutzer").Value
+            Dim passwort As String = Sub1.Attributes.GetNamedItem("ftpPasswort").Value
             ' Remote name pattern, e.g. Veran 3, Matte 2 and Beobachter "X" give
             ' "BEOB_<year>_3_M2_Beob_X.ods"; UploadFile times out after 500 ms. It shows no progress
             ' dialog: Mono's dialog for it fails in its constructor, so the upload would never start.

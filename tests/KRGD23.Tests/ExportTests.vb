@@ -9,14 +9,14 @@ Public Class ExportTests
     End Sub
 
     ' Exports through the dialog's own button (7-Zip stand-in beside the program, sheet not opened,
-    ' no upload) and gives the cells of each row of Beobachtung\archive.ods.
-    Private Shared Function Bogen() As Xml.XmlNode()()
+    ' upload only when asked) and gives the cells of each row of Beobachtung\archive.ods.
+    Private Shared Function Bogen(Optional upload As Boolean = False) As Xml.XmlNode()()
         MyProject.Forms.Form1.zielpfad = "Beobachtung"
         File.Delete("Beobachtung/archive.ods")
         Dim o = MyProject.Forms.OOexport
         o.Show()
         o.CheckBox1.Checked = False
-        o.ChB_Upload.Checked = False
+        o.ChB_Upload.Checked = upload
         o.Button1.PerformClick()
         Dim p = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("7z", "x -so Beobachtung/archive.ods content.xml") With {.UseShellExecute = False, .RedirectStandardOutput = True})
         Dim xdoc As New Xml.XmlDocument With {.PreserveWhitespace = True}
@@ -57,5 +57,35 @@ Public Class ExportTests
         Assert.Equal("Judo & Co <Süd>", z(1)(1).InnerText)
         Assert.Equal(" ", z(3)(1).InnerText)
         Assert.Equal("Neu", z(4)(1).InnerText)
+    End Sub
+
+    ' The upload logs in with settings.xml's ftpBenutzer/ftpPasswort (a local pyftpdlib as upload.example).
+    <Fact>
+    Public Sub UploadLogsInWithTheLoginOfTheSettings()
+        Dim ordner = Path.Combine(Path.GetTempPath(), "krgd-ftp-test")
+        Directory.CreateDirectory(ordner & "/kras/krgd")
+        Dim einstellungen = File.ReadAllText("settings.xml")
+        File.WriteAllText("settings.xml", einstellungen.Replace("ftpBenutzer=""upload.example"" ftpPasswort=""&lt;FTP_PASSWORD&gt;""", "ftpBenutzer=""pruefer"" ftpPasswort=""geheim"""))
+        Dim server = Process.Start(New ProcessStartInfo("/usr/bin/python3", "-m pyftpdlib -i 127.0.0.1 -p 21 -w -u pruefer -P geheim -d " & ordner) With {.UseShellExecute = False})
+        Try
+            For i As Integer = 1 To 50
+                Try
+                    Using c As New TcpClient("127.0.0.1", 21)
+                    End Using
+                    Exit For
+                Catch ex As SocketException
+                    Threading.Thread.Sleep(100)
+                End Try
+            Next
+            MyProject.Forms.OOexport.filldata()
+            MyProject.Forms.VEinstellungen.Veran = "Kreisturnier"
+            Bogen(upload:=True)
+            Assert.Single(Directory.GetFiles(ordner & "/kras/krgd", "BEOB_*.ods"))
+        Finally
+            server.Kill()
+            server.WaitForExit()
+            File.WriteAllText("settings.xml", einstellungen)
+            Directory.Delete(ordner, True)
+        End Try
     End Sub
 End Class
