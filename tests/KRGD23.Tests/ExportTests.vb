@@ -68,15 +68,7 @@ Public Class ExportTests
         File.WriteAllText("settings.xml", einstellungen.Replace("ftpBenutzer=""upload.example"" ftpPasswort=""&lt;FTP_PASSWORD&gt;""", "ftpBenutzer=""pruefer"" ftpPasswort=""geheim"""))
         Dim server = Process.Start(New ProcessStartInfo("/usr/bin/python3", "-m pyftpdlib -i 127.0.0.1 -p 21 -w -u pruefer -P geheim -d " & ordner) With {.UseShellExecute = False})
         Try
-            For i As Integer = 1 To 50
-                Try
-                    Using c As New TcpClient("127.0.0.1", 21)
-                    End Using
-                    Exit For
-                Catch ex As SocketException
-                    Threading.Thread.Sleep(100)
-                End Try
-            Next
+            TurnierTests.WarteAufServer(21)
             MyProject.Forms.OOexport.filldata()
             MyProject.Forms.VEinstellungen.Veran = "Kreisturnier"
             Bogen(upload:=True)

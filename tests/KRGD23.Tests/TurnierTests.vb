@@ -26,6 +26,19 @@ Public Class TurnierTests
         Return text
     End Function
 
+    ' Wartet, bis ein Ersatz-Server auf dem Port annimmt.
+    Friend Shared Sub WarteAufServer(port As Integer)
+        For i As Integer = 1 To 50
+            Try
+                Using c As New TcpClient("127.0.0.1", port)
+                End Using
+                Exit Sub
+            Catch ex As SocketException
+                Threading.Thread.Sleep(100)
+            End Try
+        Next
+    End Sub
+
     ' Führt aktion aus, sobald createlists als Dialog offen ist.
     Private Shared Sub ImDialog(aktion As Action(Of createlists))
         Dim t As New Timer With {.Interval = 100}
@@ -102,15 +115,7 @@ Public Class TurnierTests
         Dim stubs = "../../../../../stubs/judge-lists/"
         Dim server = Process.Start(New ProcessStartInfo("python3", stubs & "server.py " & stubs & "liste.xml") With {.UseShellExecute = False})
         Try
-            For i As Integer = 1 To 50
-                Try
-                    Using c As New TcpClient("127.0.0.1", 80)
-                    End Using
-                    Exit For
-                Catch ex As SocketException
-                    Threading.Thread.Sleep(100)
-                End Try
-            Next
+            WarteAufServer(80)
             MyProject.Forms.optionen.lang = "de"
             MyProject.Forms.InternetUpdate.Show()
             Assert.Equal("Die Kampfrichterliste wurde aktualisiert.", Meldung(Sub() MyProject.Forms.InternetUpdate.Button1.PerformClick()))
